@@ -1,0 +1,422 @@
+Public Class zone
+    ''' <summary>
+    ''' nmbr counts lines added and nmbre counts lines re-added after editing. They only grow,
+    ''' because deleting a line does not lower them.
+    ''' </summary>
+    Dim nmbr, nmbre As Integer
+
+    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ycord1.TextChanged
+
+    End Sub
+
+
+    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xcord1.TextChanged
+
+    End Sub
+
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xcord.TextChanged
+
+    End Sub
+
+    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zcord.TextChanged
+
+    End Sub
+
+    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cusname.TextChanged
+
+    End Sub
+
+    ''' <summary>
+    ''' Builds the line in the order name, 0, second corner (xcord1, ycord1, zcord1), first corner
+    ''' (xcord, ycord, zcord), 1, label. The edit and double-click parsers read fields back in this
+    ''' same order.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        'ENOS_BMX, 0, 1646, -2852, 57, 1643, -2850, 61, 1, Bmfit
+        result.Text = cusname.Text & ", " & "0, " & xcord1.Text & ", " & ycord1.Text & ", " & zcord1.Text & ", " & xcord.Text & ", " & ycord.Text & ", " & zcord.Text & ", " & "1, " & gxtname.Text
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub zcord_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles zcord.KeyPress
+        ' Only letters are caught, so digits, '-' and '.' still get through for negative and
+        ' decimal coordinates.
+        If Char.IsLetter(e.KeyChar) Then
+            MsgBox("Enter numerical values only")
+            zcord.Text = ""
+        End If
+    End Sub
+
+    Private Sub zcord1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles zcord1.KeyPress
+        If Char.IsLetter(e.KeyChar) Then
+            MsgBox("Enter numerical values only")
+            zcord1.Text = ""
+        End If
+    End Sub
+
+    Private Sub xcord_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles xcord.KeyPress
+        If Char.IsLetter(e.KeyChar) Then
+            MsgBox("Enter numerical values only")
+            xcord.Text = ""
+        End If
+    End Sub
+
+    Private Sub xcord1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles xcord1.KeyPress
+        If Char.IsLetter(e.KeyChar) Then
+            MsgBox("Enter numerical values only")
+            xcord1.Text = ""
+        End If
+    End Sub
+
+    Private Sub ycord_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ycord.KeyPress
+        If Char.IsLetter(e.KeyChar) Then
+            MsgBox("Enter numerical values only")
+            ycord.Text = ""
+        End If
+    End Sub
+
+    Private Sub ycord1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ycord1.KeyPress
+        If Char.IsLetter(e.KeyChar) Then
+            MsgBox("Enter numerical values only")
+            ycord1.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Button7's caption doubles as a mode flag. "Add Line" appends a new line, while "OK" puts
+    ''' back a line taken out by Edit.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        If result.Text = "" Then
+            MsgBox("IPL line not found.", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+
+        If Button7.Text = "Add Line" Then
+            nmbr = nmbr + 1
+            lblmsg.Text = nmbr.ToString & " IPL line(s) added" & Environment.NewLine & nmbre.ToString & " IPL line(s) edited"
+            bedit.Enabled = True
+            lst.Items.Add(result.Text)
+
+        ElseIf Button7.Text = "OK" Then
+            nmbre = nmbre + 1
+            lblmsg.Text = nmbr.ToString & " IPL line(s) added" & Environment.NewLine & nmbre.ToString & " IPL line(s) edited"
+            bedit.Enabled = True
+            lst.Items.Add(result.Text)
+
+            Button7.Text = "Add Line"
+        End If
+    End Sub
+
+    Private Sub zone_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        Dim fillvalue As String = ""
+
+        Dim line As String = ""
+
+        For h = 0 To lst.Items.Count - 1
+            If h = lst.Items.Count - 1 Then
+                line = line + lst.Items(h)
+            Else
+                line = line + lst.Items(h) & ControlChars.Lf
+            End If
+        Next
+
+        ' While an edit is pending, the edited line exists only in result, so it is appended here
+        ' to keep it from being dropped.
+        If Button7.Text = "OK" Then
+            line = line + ControlChars.Lf + result.Text
+        End If
+
+        ' With no collected lines and no pending edit this is still "zone" plus a carriage return.
+        fillvalue = "zone" + ControlChars.Cr + line
+
+        ' Every occurrence of the text "zone" in the main editor gets the collected lines inserted
+        ' right after it.
+        iplmain.Text1.Text = iplmain.Text1.Text.Replace("zone", fillvalue)
+
+    End Sub
+
+    Private Sub zone_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Retrieve is offered only when iplmain.MenuItem7 is enabled at load time.
+        If iplmain.MenuItem7.Enabled = True Then
+            Retr.Enabled = True
+        End If
+    End Sub
+
+    Private Sub bdel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bdel.Click
+        ' Comparing to "" also catches no selection, because Nothing equals "" in Visual Basic
+        ' string comparison.
+        If lst.SelectedItem = "" Then
+            MsgBox("Please Select Line First.", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+
+        Dim result As New DialogResult
+        result = MessageBox.Show("Do You Want To Delete This Line?", "IPL HELPER", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+
+        Select Case result
+            Case System.Windows.Forms.DialogResult.Yes
+
+                lst.Items.Remove(lst.SelectedItem)
+            Case System.Windows.Forms.DialogResult.No
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Collects every line between a "zone" line and the next "end" line, then cuts them out of the
+    ''' main editor.
+    ''' </summary>
+    Private Sub Retr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retr.Click
+        Dim col As Integer = 0
+        Dim found As Boolean = False
+        Dim line_text As String
+
+        For h = 0 To iplmain.Text1.Lines.Length - 1
+
+            line_text = iplmain.Text1.Lines(h)
+
+            If line_text = "zone" Then
+
+                found = True
+
+                ' Removal starts at the line after the last "zone" header seen.
+                iplmain.Text1.SelectionStart = iplmain.Text1.GetFirstCharIndexFromLine(h + 1)
+
+            ElseIf line_text = "end" Then
+
+                found = False
+
+            ElseIf found = True Then
+
+                lst.Items.Add(line_text)
+                ' Adds one for the line separator. For example, lines of 10 and 12 characters give
+                ' col = 24, which is the span cut below.
+                col = col + Len(line_text) + 1
+
+            End If
+        Next
+
+        ' This removes col characters as one block, so it matches only when the collected lines
+        ' sit directly after the header.
+        iplmain.Text1.SelectionLength = col
+        iplmain.Text1.SelectedText = ""
+
+        If col = 0 Then
+
+            MsgBox("No Line Found.", MsgBoxStyle.Information)
+
+        Else
+
+
+            MsgBox(lst.Items.Count & " Line(s) found." & Environment.NewLine & "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions", MsgBoxStyle.Information)
+            bedit.Enabled = True
+            ' Retrieve is switched off so the same lines cannot be pulled into the list twice.
+            Retr.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Splits the selected line back into the input boxes, then removes it from the list until OK
+    ''' re-adds it.
+    ''' </summary>
+    Private Sub bedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bedit.Click
+        Try
+            If lst.SelectedItem = "" Then 'if seleted line is blank then exit sub
+                MsgBox("Please Select Line First.", MsgBoxStyle.MsgBoxHelp)
+                Exit Sub
+            End If
+
+            result.Text = lst.SelectedItem
+            Dim l_1 As String
+            Dim i, type, to_do As Integer
+            Dim char_ As String
+            l_1 = Len(result.Text)
+            type = 0
+            ' type counts the commas seen so far. Fields 1 (the fixed 0) and 8 (the fixed 1) are
+            ' skipped. For example, "ENOS_BMX, 0, 1646, -2852, 57, 1643, -2850, 61, 1, Bmfit"
+            ' gives xcord1 = 1646 and gxtname = Bmfit.
+            For i = 1 To l_1
+                char_ = Mid(result.Text, i, 1)
+                If char_ = "," Then
+                    If type = 0 Then
+                        cusname.Text = Mid(result.Text, 1, i - 1)
+                        cusname.Text = cusname.Text.Trim
+                        to_do = i + 1
+                        type = type + 1
+                    ElseIf type = 1 Then
+
+                        to_do = i + 1
+                        type = type + 1
+                    ElseIf type = 2 Then
+                        Dim typecount As Integer
+                        typecount = i - to_do
+                        xcord1.Text = Mid(result.Text, to_do, typecount)
+                        xcord1.Text = xcord1.Text.Trim
+                        to_do = i + 1
+                        type = type + 1
+                    ElseIf type = 3 Then
+                        Dim typecount As Integer
+                        typecount = i - to_do
+                        ycord1.Text = Mid(result.Text, to_do, typecount)
+                        ycord1.Text = ycord1.Text.Trim
+                        to_do = i + 1
+                        type = type + 1
+                    ElseIf type = 4 Then
+                        Dim typecount As Integer
+                        typecount = i - to_do
+                        zcord1.Text = Mid(result.Text, to_do, typecount)
+                        zcord1.Text = zcord1.Text.Trim
+                        to_do = i + 1
+                        type = type + 1
+                    ElseIf type = 5 Then
+                        Dim typecount As Integer
+                        typecount = i - to_do
+                        xcord.Text = Mid(result.Text, to_do, typecount)
+                        xcord.Text = xcord.Text.Trim
+                        to_do = i + 1
+                        type = type + 1
+                    ElseIf type = 6 Then
+                        Dim typecount As Integer
+                        typecount = i - to_do
+                        ycord.Text = Mid(result.Text, to_do, typecount)
+                        ycord.Text = ycord.Text.Trim
+                        to_do = i + 1
+                        type = type + 1
+                    ElseIf type = 7 Then
+                        Dim typecount As Integer
+                        typecount = i - to_do
+                        zcord.Text = Mid(result.Text, to_do, typecount)
+                        zcord.Text = zcord.Text.Trim
+                        to_do = i + 1
+                        type = type + 1
+                    ElseIf type = 8 Then
+
+                        to_do = i + 1
+                        type = type + 1
+                    End If
+
+                    ' Runs right after the ninth comma and takes the rest of the line as the
+                    ' label. type then becomes 10, so any later comma stays inside the label.
+                    If type = 9 Then
+                        Dim typecount As Integer
+                        ' For example, with l_1 = 20 and the ninth comma at i = 14, this takes 6
+                        ' characters starting at i + 1. That covers the space, which Trim then
+                        ' drops.
+                        typecount = l_1 - i
+                        gxtname.Text = Mid(result.Text, to_do, typecount)
+                        gxtname.Text = gxtname.Text.Trim
+                        to_do = i + 1
+                        type = type + 1
+                    End If
+                End If
+            Next
+            ' Edit stays off until OK puts the line back, which stops a second line from being
+            ' taken out while one is pending.
+            bedit.Enabled = False
+            Button7.Text = "OK"
+            ' From here on the line lives only in result.
+            lst.Items.Remove(lst.SelectedItem)
+        Catch
+            MsgBox("IPL Contains some other characters like '#' or any.Please remove it then use.")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Uses the same parsing as Edit, but it leaves the list and the Button7 mode unchanged, so the
+    ''' fields can be reused to make a new line.
+    ''' </summary>
+    Private Sub lst_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst.DoubleClick
+
+        ' With nothing selected this sets result to an empty string and the loop does not run.
+        result.Text = lst.SelectedItem
+        Dim l_1 As String
+        Dim i, type, to_do As Integer
+        Dim char_ As String
+        l_1 = Len(result.Text)
+        type = 0
+        For i = 1 To l_1
+            char_ = Mid(result.Text, i, 1)
+            If char_ = "," Then
+                If type = 0 Then
+                    cusname.Text = Mid(result.Text, 1, i - 1)
+                    cusname.Text = cusname.Text.Trim
+                    to_do = i + 1
+                    type = type + 1
+                ElseIf type = 1 Then
+
+                    to_do = i + 1
+                    type = type + 1
+                ElseIf type = 2 Then
+                    Dim typecount As Integer
+                    typecount = i - to_do
+                    xcord1.Text = Mid(result.Text, to_do, typecount)
+                    xcord1.Text = xcord1.Text.Trim
+                    to_do = i + 1
+                    type = type + 1
+                ElseIf type = 3 Then
+                    Dim typecount As Integer
+                    typecount = i - to_do
+                    ycord1.Text = Mid(result.Text, to_do, typecount)
+                    ycord1.Text = ycord1.Text.Trim
+                    to_do = i + 1
+                    type = type + 1
+                ElseIf type = 4 Then
+                    Dim typecount As Integer
+                    typecount = i - to_do
+                    zcord1.Text = Mid(result.Text, to_do, typecount)
+                    zcord1.Text = zcord1.Text.Trim
+                    to_do = i + 1
+                    type = type + 1
+                ElseIf type = 5 Then
+                    Dim typecount As Integer
+                    typecount = i - to_do
+                    xcord.Text = Mid(result.Text, to_do, typecount)
+                    xcord.Text = xcord.Text.Trim
+                    to_do = i + 1
+                    type = type + 1
+                ElseIf type = 6 Then
+                    Dim typecount As Integer
+                    typecount = i - to_do
+                    ycord.Text = Mid(result.Text, to_do, typecount)
+                    ycord.Text = ycord.Text.Trim
+                    to_do = i + 1
+                    type = type + 1
+                ElseIf type = 7 Then
+                    Dim typecount As Integer
+                    typecount = i - to_do
+                    zcord.Text = Mid(result.Text, to_do, typecount)
+                    zcord.Text = zcord.Text.Trim
+                    to_do = i + 1
+                    type = type + 1
+                ElseIf type = 8 Then
+
+                    to_do = i + 1
+                    type = type + 1
+                End If
+
+                If type = 9 Then
+                    Dim typecount As Integer
+                    typecount = l_1 - i
+                    gxtname.Text = Mid(result.Text, to_do, typecount)
+                    gxtname.Text = gxtname.Text.Trim
+                    to_do = i + 1
+                    type = type + 1
+                End If
+            End If
+        Next
+
+
+    End Sub
+
+    Private Sub lst_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst.SelectedIndexChanged
+        ' Delete is enabled only while an item is selected. No selection compares equal to "".
+        If lst.SelectedItem = "" Then
+            bdel.Enabled = False
+        Else
+            bdel.Enabled = True
+        End If
+    End Sub
+
+End Class
