@@ -66,7 +66,7 @@ Partial Public Class Vehiclesp
     ''' Splits the selected entry on commas. Field n is the text between comma n and comma n+1, so a
     ''' field is read only when a comma follows it. Anything after the last comma is never read.
     ''' </summary>
-    Private Sub lst_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lst_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst.DoubleClick
         result.Text = lst.SelectedItem
         Dim i As Integer
         Dim x, j As Integer
@@ -142,7 +142,7 @@ Partial Public Class Vehiclesp
         Next i
     End Sub
 
-    Private Sub lst_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lst_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst.SelectedIndexChanged
         ' With no selection, SelectedItem is Nothing, which VB treats as equal to "", so delete
         ' stays disabled.
         If lst.SelectedItem = "" Then

@@ -2,6 +2,98 @@ Partial Public Class Vehiclesp
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' The model codes in the order of the id list, the inverse of vehi().
+    ''' </summary>
+    Dim codes() As Integer = { _
+        445, 602, 416, 592, 577, 485, 568, 429, 433, 511, 499, 459, 581, 424, 509, 536, 496, _
+        504, 481, 422, 498, 609, 401, 575, 518, 402, 541, 482, 431, 438, 457, 527, 483, 548, _
+        524, 415, 542, 589, 437, 472, 532, 480, 512, 578, 473, 593, 486, 406, 573, 507, 562, _
+        585, 427, 419, 587, 462, 610, 490, 528, 521, 533, 407, 544, 565, 455, 530, 526, 463, _
+        466, 604, 492, 474, 588, 434, 502, 503, 494, 523, 579, 425, 545, 520, 411, 546, 559, _
+        493, 508, 571, 400, 595, 417, 403, 517, 410, 484, 487, 551, 500, 444, 556, 557, 418, _
+        510, 572, 423, 414, 516, 553, 488, 582, 522, 467, 443, 470, 461, 404, 603, 600, 448, _
+        596, 597, 598, 497, 599, 413, 430, 426, 436, 547, 471, 563, 489, 505, 594, 453, 479, _
+        534, 432, 515, 442, 440, 476, 601, 475, 543, 605, 468, 495, 567, 447, 428, 405, 519, _
+        460, 535, 606, 607, 458, 469, 452, 446, 580, 608, 439, 561, 409, 513, 560, 550, 506, _
+        574, 566, 549, 514, 420, 576, 525, 531, 408, 450, 435, 584, 591, 454, 583, 451, 558, _
+        611, 552, 540, 491, 412, 539, 478, 421, 586, 529, 555, 456, 554, 477}
+    Dim nmbr, nmbre As Integer
+
+    ''' <summary>
+    ''' Builds "x, y, z, rotation, model code, primary colour, secondary colour, 1, alarm, door lock,
+    ''' 0, 0". No vehicle chosen leaves result as it was.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If id.SelectedIndex = -1 Then Exit Sub
+        Dim r As String = roat.SelectedItem
+        If roatxt.Visible = True Then r = roatxt.Text.Trim
+        result.Text = xcord.Text & ", " & ycord.Text & ", " & zcord.Text & ", " & r & ", " & codes(id.SelectedIndex) & ", " & prim.Text & ", " & secon.Text & ", 1, " & alarm.Text & ", " & door.Text & ", 0, 0"
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        color1.ShowDialog()
+        prim.Text = color1.scol
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        color1.ShowDialog()
+        secon.Text = color1.scol
+    End Sub
+
+    ''' <summary>
+    ''' 0, 90, 180 and 270 show their picture, and Other shows roatxt for a typed rotation.
+    ''' </summary>
+    Private Sub roat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles roat.SelectedIndexChanged
+        PictureBox1.Visible = roat.SelectedIndex = 0
+        PictureBox2.Visible = roat.SelectedIndex = 1
+        PictureBox3.Visible = roat.SelectedIndex = 2
+        PictureBox4.Visible = roat.SelectedIndex = 3
+        roatxt.Visible = roat.SelectedIndex = 4
+    End Sub
+
+    Private Sub xcord_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles xcord.KeyPress, ycord.KeyPress, zcord.KeyPress, roatxt.KeyPress, prim.KeyPress, secon.KeyPress, alarm.KeyPress, door.KeyPress
+        numbersonly(sender, e)
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        addline(result, Button7, bedit, lst, lblmsg, nmbr, nmbre)
+    End Sub
+
+    Private Sub Vehiclesp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        writeback("cars", lst, Button7, result)
+    End Sub
+
+    Private Sub Vehiclesp_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Retrieve is offered only while iplmain.MenuItem7 is enabled.
+        If iplmain.MenuItem7.Enabled = True Then
+            Retr.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Retr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retr.Click
+        retrieve("cars", lst, bedit, Retr)
+    End Sub
+
+    Private Sub bedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bedit.Click
+        ' The double-click reads the line into the fields. A model code that is not a number
+        ' reaches the Catch, and the line stays in the list.
+        Try
+            If lst.SelectedItem <> "" Then lst_DoubleClick(sender, e)
+            editline(lst, bedit, Button7)
+        Catch
+            MsgBox("IPL Contains some other characters like '#' or any.Please remove it then use.")
+        End Try
+    End Sub
+
+    Private Sub bdel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bdel.Click
+        deleteline(lst)
+    End Sub
+
+    ''' <summary>
     ''' Selects the list entry for the model code held in vehin, which has to be set before this
     ''' runs. The code is not used as an index. Each code has one fixed position, so the list must
     ''' keep exactly the order these branches assume.

@@ -11,6 +11,11 @@ Partial Public Class color1
     Friend WithEvents blue As System.Windows.Forms.Button
 
     ''' <summary>
+    ''' The colour last chosen, read by the Vehicles Placer after ShowDialog returns.
+    ''' </summary>
+    Friend scol As String
+
+    ''' <summary>
     ''' Each tick moves the single visible cancel button one step: red, then blue, then yellow, then
     ''' pink, then back to red. The branches are tested in that order, so if more than one button is
     ''' visible the first match wins and the other three are hidden. If none is visible, no branch

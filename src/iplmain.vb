@@ -5,8 +5,8 @@
 Public Class iplmain
     ''' <summary>
     ''' Set only by the close prompt. Once set, a successful SaveFile ends the program with End
-    ''' instead of returning. It is never cleared, so any later successful save also ends the
-    ''' program.
+    ''' instead of returning. The prompt clears it again when that save did not end the program,
+    ''' so a later save returns as usual.
     ''' </summary>
     Private checks As Boolean = False
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -291,7 +291,10 @@ Public Class iplmain
                     ' Hidden first because End skips the normal close, and the tray icon would
                     ' otherwise stay in the notification area.
                     NIcon.Visible = False
-                    Return SaveFile()
+                    ' Still running here means the save did not finish, so the close is called off.
+                    SaveFile()
+                    checks = False
+                    Return False
                 Case Windows.Forms.DialogResult.No
                     ' Changes are dropped. Clearing the flag keeps the question from being asked
                     ' again.
