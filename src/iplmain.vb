@@ -313,6 +313,12 @@ Public Class iplmain
     ''' iplnew rely on or undo.
     ''' </summary>
     Private Sub Text1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text1.TextChanged
+        ' Windows' rich edit keeps every line break as one LF, and the tools count them so. Mono keeps
+        ' CR LF and a lone CR as they are given, so they are made one LF here.
+        If InStr(Text1.Text, vbCr) Then
+            Text1.Text = Replace(Replace(Text1.Text, vbCrLf, vbLf), vbCr, vbLf)
+            Exit Sub
+        End If
         If Text1.Text = "" Then
             MenuItem7.Enabled = False
             MenuItem5.Enabled = False
