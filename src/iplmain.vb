@@ -319,6 +319,9 @@ Public Class iplmain
             Text1.Text = Replace(Replace(Text1.Text, vbCrLf, vbLf), vbCr, vbLf)
             Exit Sub
         End If
+        ' Mono's rich text box also keeps a stale selection once its text is replaced, so that the
+        ' tools' SelectionStart and SelectionLength would cut nothing. Selecting anew clears it.
+        Text1.Select(Text1.SelectionStart, Text1.SelectionLength)
         If Text1.Text = "" Then
             MenuItem7.Enabled = False
             MenuItem5.Enabled = False
