@@ -61,6 +61,18 @@ Partial Public Class color1
     End Sub
 
     ''' <summary>
+    ''' Mono gives the other windows back only when a modal form closes, not when it hides as every
+    ''' handler here does, so hiding gives them back.
+    ''' </summary>
+    Private Sub color1_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        If Visible = False Then
+            For Each f As Form In Application.OpenForms
+                f.Enabled = True
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Cancel stores "-1", which no palette button stores, so readers can tell a cancel apart from
     ''' any real choice.
     ''' </summary>

@@ -50,10 +50,10 @@ Module UI
     End Sub
 
     ''' <summary>
-    ''' Raises a protected On... event method, as typing or clicking in the control would.
+    ''' Raises a protected On... event method, as typing, clicking or time would.
     ''' </summary>
-    Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    Sub Raise(ByVal c As Object, ByVal name As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     Sub Type(ByVal box As Control, ByVal key As Char)

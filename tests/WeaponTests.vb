@@ -43,16 +43,18 @@ Public Class WeaponTests
     End Sub
 
     <Fact>
-    Public Sub LinesWrittenBackCanBeRetrievedAgain()
+    Public Sub LinesRetrievedAndWrittenBackCanBeRetrievedAgain()
         Run(Sub()
-                Forms.iplmain.NewToolStripMenuItem.PerformClick()
-                WithALine().Close()
-                Dim w = Forms.weapon
-                w.Show()
-                Answer("OK")
-                w.Retr.PerformClick()
-                Assert.Equal({"26, 1.5, -2, 3"}, w.lst.Items.Cast(Of String)())
-                Assert.Equal({"pick", "end"}, Forms.iplmain.Text1.Lines.Skip(8).Take(2))
+                Forms.iplmain.Text1.Text = "pick" & vbLf & "26, 1, 2, 3" & vbLf & "end"
+                For i = 1 To 2
+                    Dim w = Forms.weapon
+                    w.Show()
+                    Answer("OK")
+                    w.Retr.PerformClick()
+                    Assert.Equal({"26, 1, 2, 3"}, w.lst.Items.Cast(Of String)())
+                    Assert.Equal({"pick", "end"}, Forms.iplmain.Text1.Lines)
+                    w.Close()
+                Next
             End Sub)
     End Sub
 
