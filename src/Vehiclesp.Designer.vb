@@ -107,16 +107,16 @@ Partial Class Vehiclesp
         '
         Me.prim.Location = New System.Drawing.Point(152, 136)
         Me.prim.Name = "prim"
-        Me.prim.Size = New System.Drawing.Size(56, 20)
+        Me.prim.Size = New System.Drawing.Size(48, 20)
         Me.prim.TabIndex = 6
         Me.prim.Text = "Primary"
         '
         'Button3
         '
         Me.Button3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button3.Location = New System.Drawing.Point(208, 136)
+        Me.Button3.Location = New System.Drawing.Point(200, 136)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(20, 20)
+        Me.Button3.Size = New System.Drawing.Size(28, 20)
         Me.Button3.TabIndex = 7
         Me.Button3.Text = "..."
         '
@@ -124,16 +124,16 @@ Partial Class Vehiclesp
         '
         Me.secon.Location = New System.Drawing.Point(232, 136)
         Me.secon.Name = "secon"
-        Me.secon.Size = New System.Drawing.Size(56, 20)
+        Me.secon.Size = New System.Drawing.Size(48, 20)
         Me.secon.TabIndex = 8
         Me.secon.Text = "Secondary"
         '
         'Button4
         '
         Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button4.Location = New System.Drawing.Point(288, 136)
+        Me.Button4.Location = New System.Drawing.Point(280, 136)
         Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(20, 20)
+        Me.Button4.Size = New System.Drawing.Size(28, 20)
         Me.Button4.TabIndex = 9
         Me.Button4.Text = "..."
         '
