@@ -49,12 +49,12 @@ Partial Public Class color1
 
 
     ''' <summary>
-    ''' Load hides three of the four cancel buttons and leaves red as it was, so the first tick
-    ''' finds red visible and starts the cycle there. Load runs only before the form is first shown.
-    ''' Because every handler calls Hide rather than Close, the same instance can be shown again,
-    ''' and the cycle then resumes from whichever button was visible when it was hidden.
+    ''' Load shows red and hides the other three cancel buttons, so the first tick finds red visible
+    ''' and starts the cycle there. Every handler calls Hide rather than Close, so the same instance
+    ''' is shown again; Mono raises Load at every ShowDialog, and each opening then starts at red.
     ''' </summary>
     Private Sub color1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        red.Visible = True
         yellow.Visible = False
         blue.Visible = False
         pink.Visible = False
@@ -576,6 +576,56 @@ Partial Public Class color1
 
     Private Sub Button81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button81.Click
         scol = "81"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button90.Click
+        scol = "90"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button91.Click
+        scol = "91"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
+        scol = "92"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button93.Click
+        scol = "93"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button94.Click
+        scol = "94"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button95.Click
+        scol = "95"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button96.Click
+        scol = "96"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button97.Click
+        scol = "97"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button98.Click
+        scol = "98"
+        Me.Hide()
+    End Sub
+
+    Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button99.Click
+        scol = "99"
         Me.Hide()
     End Sub
 

@@ -222,60 +222,70 @@ Public Class enex
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             xcord.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub xcord1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles xcord1.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             xcord1.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub ycord_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ycord.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             ycord.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub ycord1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ycord1.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             ycord1.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub zcord_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles zcord.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             zcord.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub zcord1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles zcord1.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             zcord1.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub radentx_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles radentx.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             radentx.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub radenty_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles radenty.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             radenty.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub renttxt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles renttxt.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             renttxt.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub rexittxt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rexittxt.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             rexittxt.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -284,6 +294,7 @@ Public Class enex
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             timeof.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -291,6 +302,7 @@ Public Class enex
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             timeon.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -298,18 +310,21 @@ Public Class enex
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             tno.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub type_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles type.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             type.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub flag_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles flag.KeyPress
         If (Char.IsLetter(e.KeyChar)) Then
             MsgBox("Enter numerical values only")
             flag.Text = ""
+            e.Handled = True
         End If
     End Sub
 

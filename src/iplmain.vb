@@ -143,7 +143,12 @@ Public Class iplmain
         MsgBox("Not Available At The Moment.")
     End Sub
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start("http://www.mods.example/show.php?id=1849")
+        ' Mono on Unix no longer hands a web address to the desktop's opener, so xdg-open gets it.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", "http://www.mods.example/show.php?id=1849")
+        Else
+            Process.Start("http://www.mods.example/show.php?id=1849")
+        End If
     End Sub
     Private Sub MenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
         ' The "?" buttons are hidden in the designer, so this is the only way they appear.
@@ -291,9 +296,11 @@ Public Class iplmain
                     ' Hidden first because End skips the normal close, and the tray icon would
                     ' otherwise stay in the notification area.
                     NIcon.Visible = False
-                    ' Still running here means the save did not finish, so the close is called off.
+                    ' Still running here means the save did not finish, so the close is called off
+                    ' and the tray icon comes back.
                     SaveFile()
                     checks = False
+                    NIcon.Visible = True
                     Return False
                 Case Windows.Forms.DialogResult.No
                     ' Changes are dropped. Clearing the flag keeps the question from being asked

@@ -68,6 +68,7 @@ Module iplsection
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             box.Text = ""
+            e.Handled = True
         End If
     End Sub
 

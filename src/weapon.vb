@@ -170,6 +170,7 @@ Public Class weapon
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             xcord.Text = ""
+            e.Handled = True
         End If
 
     End Sub
@@ -178,6 +179,7 @@ Public Class weapon
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             ycord.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -185,6 +187,7 @@ Public Class weapon
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             zcord.Text = ""
+            e.Handled = True
         End If
     End Sub
 

@@ -46,6 +46,7 @@ Public Class zone
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             zcord.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -53,6 +54,7 @@ Public Class zone
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             zcord1.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -60,6 +62,7 @@ Public Class zone
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             xcord.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -67,6 +70,7 @@ Public Class zone
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             xcord1.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -74,6 +78,7 @@ Public Class zone
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             ycord.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -81,6 +86,7 @@ Public Class zone
         If Char.IsLetter(e.KeyChar) Then
             MsgBox("Enter numerical values only")
             ycord1.Text = ""
+            e.Handled = True
         End If
     End Sub
 

@@ -116,6 +116,7 @@ Public Class MainWindowTests
                 Answer("Yes", "Cancel")
                 m.Close()
                 Assert.True(m.Visible)
+                Assert.True(m.NIcon.Visible)
                 m.Save.FileName = path
                 Answer("Save")
                 m.MenuItem5.PerformClick()
@@ -162,6 +163,30 @@ Public Class MainWindowTests
                 m.Text1.SelectedText = "d"
                 m.undo.PerformClick()
                 Assert.Equal("abcabc", m.Text1.Text.TrimEnd())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheCordsTellerLinkHandsItsAddressToTheOpenerAndTheProgramGoesOn()
+        Run(Sub()
+                Dim m = Forms.iplmain
+                Dim dir = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+                Dim opener = IO.Path.Combine(dir, "xdg-open")
+                IO.File.WriteAllText(opener, "#!/bin/sh" & vbLf & "echo ""$1"" > ""$0.tmp"" && mv ""$0.tmp"" ""$0.url""" & vbLf)
+                Process.Start("chmod", "+x " & opener).WaitForExit()
+                Dim path = Environment.GetEnvironmentVariable("PATH")
+                Environment.SetEnvironmentVariable("PATH", dir & ":" & path)
+                Try
+                    Raise(m.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(m.LinkLabel1.Links(0)))
+                Finally
+                    Environment.SetEnvironmentVariable("PATH", path)
+                End Try
+                Dim waited = Stopwatch.StartNew()
+                Do Until IO.File.Exists(opener & ".url") OrElse waited.ElapsedMilliseconds > 10000
+                    Threading.Thread.Sleep(50)
+                Loop
+                Assert.Equal("http://www.mods.example/show.php?id=1849", IO.File.ReadAllText(opener & ".url").Trim())
+                Assert.True(m.Visible)
             End Sub)
     End Sub
 

@@ -56,8 +56,13 @@ Module UI
         c.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
-    Sub Type(ByVal box As Control, ByVal key As Char)
-        Raise(box, "OnKeyPress", New KeyPressEventArgs(key))
+    ''' <summary>
+    ''' Types key into box: a key that no handler marks handled goes in, as it does from the keyboard.
+    ''' </summary>
+    Sub Type(ByVal box As TextBoxBase, ByVal key As Char)
+        Dim e As New KeyPressEventArgs(key)
+        Raise(box, "OnKeyPress", e)
+        If Not e.Handled Then box.SelectedText = key
     End Sub
 
     Private Function Start() As Threading.Thread
