@@ -67,79 +67,86 @@ Partial Public Class Vehiclesp
     ''' field is read only when a comma follows it. Anything after the last comma is never read.
     ''' </summary>
     Private Sub lst_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst.DoubleClick
-        result.Text = lst.SelectedItem
-        Dim i As Integer
-        Dim x, j As Integer
-        Dim l As Integer
-        Dim s As String = Len(result.Text)
-        For i = 1 To s
-            Dim y As String = Mid(result.Text, i, 1)
-            If y = "," Then
-                ' x counts the commas seen so far, and j is the 1-based start of the current
-                ' field. Example: "12,34," gives xcord "12" at i=3, then j=4, l=6-4=2 and ycord
-                ' "34".
-                If x = 0 Then
-                    xcord.Text = Mid(result.Text, 1, i - 1)
-                    j = i + 1
-                    x = x + 1
-                ElseIf x = 1 Then
-                    l = i - j
-                    ycord.Text = Mid(result.Text, j, l)
-                    ycord.Text = ycord.Text.Trim()
-                    j = i + 1
-                    x = x + 1
-                ElseIf x = 2 Then
-                    l = i - j
-                    zcord.Text = Mid(result.Text, j, l)
-                    zcord.Text = zcord.Text.Trim()
-                    j = i + 1
-                    x = x + 1
-                ElseIf x = 3 Then
-                    l = i - j
-                    ' rot keeps the raw, untrimmed text. roation() reads it, so it must be set
-                    ' before that call.
-                    rot = Mid(result.Text, j, l)
-                    roation()
-                    j = i + 1
-                    x = x + 1
-                ElseIf x = 4 Then
-                    l = i - j
-                    ' The field text is converted to Integer on assignment, before vehi() runs.
-                    vehin = Mid(result.Text, j, l)
-                    vehi()
-                    j = i + 1
-                    x = x + 1
-                ElseIf x = 5 Then
-                    l = i - j
-                    prim.Text = Mid(result.Text, j, l)
-                    prim.Text = prim.Text.Trim()
-                    j = i + 1
-                    x = x + 1
-                ElseIf x = 6 Then
-                    l = i - j
-                    secon.Text = Mid(result.Text, j, l)
-                    secon.Text = secon.Text.Trim()
-                    j = i + 1
-                    x = x + 1
-                ElseIf x = 7 Then
-                    ' The eighth field is passed over without being shown.
-                    j = i + 1
-                    x = x + 1
-                ElseIf x = 8 Then
-                    l = i - j
-                    alarm.Text = Mid(result.Text, j, l)
-                    alarm.Text = alarm.Text.Trim()
-                    j = i + 1
-                    x = x + 1
-                ElseIf x = 9 Then
-                    l = i - j
-                    door.Text = Mid(result.Text, j, l)
-                    door.Text = door.Text.Trim()
-                    j = i + 1
-                    x = x + 1
+        ' A line taken out by Edit lives only in result until OK, so it is not overwritten.
+        If Button7.Text = "OK" Then Exit Sub
+        Try
+            result.Text = lst.SelectedItem
+            Dim i As Integer
+            Dim x, j As Integer
+            Dim l As Integer
+            Dim s As String = Len(result.Text)
+            For i = 1 To s
+                Dim y As String = Mid(result.Text, i, 1)
+                If y = "," Then
+                    ' x counts the commas seen so far, and j is the 1-based start of the current
+                    ' field. Example: "12,34," gives xcord "12" at i=3, then j=4, l=6-4=2 and ycord
+                    ' "34".
+                    If x = 0 Then
+                        xcord.Text = Mid(result.Text, 1, i - 1)
+                        j = i + 1
+                        x = x + 1
+                    ElseIf x = 1 Then
+                        l = i - j
+                        ycord.Text = Mid(result.Text, j, l)
+                        ycord.Text = ycord.Text.Trim()
+                        j = i + 1
+                        x = x + 1
+                    ElseIf x = 2 Then
+                        l = i - j
+                        zcord.Text = Mid(result.Text, j, l)
+                        zcord.Text = zcord.Text.Trim()
+                        j = i + 1
+                        x = x + 1
+                    ElseIf x = 3 Then
+                        l = i - j
+                        ' rot keeps the raw, untrimmed text. roation() reads it, so it must be set
+                        ' before that call.
+                        rot = Mid(result.Text, j, l)
+                        roation()
+                        j = i + 1
+                        x = x + 1
+                    ElseIf x = 4 Then
+                        l = i - j
+                        ' The field text is converted to Integer on assignment, before vehi() runs.
+                        vehin = Mid(result.Text, j, l)
+                        vehi()
+                        j = i + 1
+                        x = x + 1
+                    ElseIf x = 5 Then
+                        l = i - j
+                        prim.Text = Mid(result.Text, j, l)
+                        prim.Text = prim.Text.Trim()
+                        j = i + 1
+                        x = x + 1
+                    ElseIf x = 6 Then
+                        l = i - j
+                        secon.Text = Mid(result.Text, j, l)
+                        secon.Text = secon.Text.Trim()
+                        j = i + 1
+                        x = x + 1
+                    ElseIf x = 7 Then
+                        ' The eighth field is passed over without being shown.
+                        j = i + 1
+                        x = x + 1
+                    ElseIf x = 8 Then
+                        l = i - j
+                        alarm.Text = Mid(result.Text, j, l)
+                        alarm.Text = alarm.Text.Trim()
+                        j = i + 1
+                        x = x + 1
+                    ElseIf x = 9 Then
+                        l = i - j
+                        door.Text = Mid(result.Text, j, l)
+                        door.Text = door.Text.Trim()
+                        j = i + 1
+                        x = x + 1
+                    End If
                 End If
-            End If
-        Next i
+            Next i
+        Catch When sender Is lst
+            ' Edit, the other caller, reports a model code that isn't a number in its own Catch.
+            MsgBox("IPL Contains some other characters like '#' or any.Please remove it then use.")
+        End Try
     End Sub
 
     Private Sub lst_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst.SelectedIndexChanged

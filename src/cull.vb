@@ -54,6 +54,8 @@ Public Class cull
     ''' text, so the fields can be reused to make a new line.
     ''' </summary>
     Private Sub lst_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst.DoubleClick
+        ' A line taken out by Edit lives only in result until OK, so it is not overwritten.
+        If Button7.Text = "OK" Then Exit Sub
         result.Text = lst.SelectedItem
         splitline(result.Text, xcord, ycord, zcord, lenx, leny, Nothing, widx, widy, topz, flag, Nothing)
     End Sub

@@ -13,8 +13,8 @@ Public Class enex
     End Sub
     ''' <summary>
     ''' Runs on every close, whether from Exit, Esc (Button2 is the CancelButton) or the close box,
-    ''' and writes lst back into Text1 after the "enex" header. No separator follows the last entry:
-    ''' the header's own line break, left in place by Retr_Click, separates it from "end".
+    ''' and writes lst back into Text1 after the first "enex" header. No separator follows the last
+    ''' entry: the header's own line break, left in place by Retr_Click, separates it from "end".
     ''' </summary>
     Private Sub enex_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim str1 As String = ""
@@ -36,9 +36,8 @@ Public Class enex
         ' A carriage return, not Chr(10), goes between the header and the first line. With an
         ' empty list, str1 is just "enex" followed by that carriage return.
         str1 = "enex" + Chr(13) + s
-        ' Replace acts on every occurrence of "enex" in Text1, including inside longer words, and
-        ' each occurrence gets the whole list inserted after it.
-        iplmain.Text1.Text = iplmain.Text1.Text.Replace("enex", str1)
+        ' Only the first "enex" header line gets the list, where Retr_Click took it from.
+        iplmain.Text1.Text = New Regex("^enex$", RegexOptions.Multiline).Replace(iplmain.Text1.Text, Function(m) str1, 1)
 
     End Sub
 
@@ -383,123 +382,130 @@ Public Class enex
 
     ''' <summary>
     ''' Uses the same parse as bedit_Click, but leaves the line in lst and Button7 on "Add Line".
-    ''' Adding afterwards appends a second copy of the line.
+    ''' Adding afterwards appends a second copy of the line. A line that won't parse is reported as
+    ''' Edit reports it.
     ''' </summary>
     Private Sub lst_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lst.DoubleClick
-        result.Text = lst.SelectedItem
-        Dim res As String = Len(result.Text), startc, LDI As Integer, c As Integer
-        Dim s As String, s1 As Integer
-        For LDI = 1 To res Step 1
-            s = Mid(result.Text, LDI, 1)
-            If s = "," Then
-                If c = 0 Then
-                    xcord.Text = Mid(result.Text, 1, LDI - 1)
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 1 Then
-                    s1 = LDI - startc
-                    ycord.Text = Mid(result.Text, startc, s1)
-                    ycord.Text = ycord.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 2 Then
-                    s1 = LDI - startc
-                    zcord.Text = Mid(result.Text, startc, s1)
-                    zcord.Text = zcord.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 3 Then
-                    s1 = LDI - startc
-                    renttxt.Text = Mid(result.Text, startc, s1)
-                    renttxt.Text = renttxt.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 4 Then
-                    s1 = LDI - startc
-                    radentx.Text = Mid(result.Text, startc, s1)
-                    radentx.Text = radentx.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 5 Then
-                    s1 = LDI - startc
-                    radenty.Text = Mid(result.Text, startc, s1)
-                    radenty.Text = radenty.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 6 Then
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 7 Then
-                    s1 = LDI - startc
-                    xcord1.Text = Mid(result.Text, startc, s1)
-                    xcord1.Text = xcord1.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 8 Then
-                    s1 = LDI - startc
-                    ycord1.Text = Mid(result.Text, startc, s1)
-                    ycord1.Text = ycord1.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 9 Then
-                    s1 = LDI - startc
-                    zcord1.Text = Mid(result.Text, startc, s1)
-                    zcord1.Text = zcord1.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 10 Then
-                    s1 = LDI - startc
-                    rotex = Mid(result.Text, startc, s1)
-                    roationex()
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 11 Then
-                    s1 = LDI - startc
-                    tno.Text = Mid(result.Text, startc, s1)
-                    tno.Text = tno.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 12 Then
-                    s1 = LDI - startc
-                    type.Text = Mid(result.Text, startc, s1)
-                    type.Text = type.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 13 Then
-                    s1 = LDI - startc
-                    nme.Text = Mid(result.Text, startc, s1)
-                    nme.Text = nme.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 14 Then
-                    s1 = LDI - startc
-                    enx = Mid(result.Text, startc, s1)
-                    enxe()
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 15 Then
-                    s1 = LDI - startc
-                    flag.Text = Mid(result.Text, startc, s1)
-                    flag.Text = flag.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                ElseIf c = 16 Then
-                    s1 = LDI - startc
-                    timeon.Text = Mid(result.Text, startc, s1)
-                    timeon.Text = timeon.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
+        ' A line taken out by Edit lives only in result until OK, so it is not overwritten.
+        If Button7.Text = "OK" Then Exit Sub
+        Try
+            result.Text = lst.SelectedItem
+            Dim res As String = Len(result.Text), startc, LDI As Integer, c As Integer
+            Dim s As String, s1 As Integer
+            For LDI = 1 To res Step 1
+                s = Mid(result.Text, LDI, 1)
+                If s = "," Then
+                    If c = 0 Then
+                        xcord.Text = Mid(result.Text, 1, LDI - 1)
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 1 Then
+                        s1 = LDI - startc
+                        ycord.Text = Mid(result.Text, startc, s1)
+                        ycord.Text = ycord.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 2 Then
+                        s1 = LDI - startc
+                        zcord.Text = Mid(result.Text, startc, s1)
+                        zcord.Text = zcord.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 3 Then
+                        s1 = LDI - startc
+                        renttxt.Text = Mid(result.Text, startc, s1)
+                        renttxt.Text = renttxt.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 4 Then
+                        s1 = LDI - startc
+                        radentx.Text = Mid(result.Text, startc, s1)
+                        radentx.Text = radentx.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 5 Then
+                        s1 = LDI - startc
+                        radenty.Text = Mid(result.Text, startc, s1)
+                        radenty.Text = radenty.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 6 Then
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 7 Then
+                        s1 = LDI - startc
+                        xcord1.Text = Mid(result.Text, startc, s1)
+                        xcord1.Text = xcord1.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 8 Then
+                        s1 = LDI - startc
+                        ycord1.Text = Mid(result.Text, startc, s1)
+                        ycord1.Text = ycord1.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 9 Then
+                        s1 = LDI - startc
+                        zcord1.Text = Mid(result.Text, startc, s1)
+                        zcord1.Text = zcord1.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 10 Then
+                        s1 = LDI - startc
+                        rotex = Mid(result.Text, startc, s1)
+                        roationex()
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 11 Then
+                        s1 = LDI - startc
+                        tno.Text = Mid(result.Text, startc, s1)
+                        tno.Text = tno.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 12 Then
+                        s1 = LDI - startc
+                        type.Text = Mid(result.Text, startc, s1)
+                        type.Text = type.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 13 Then
+                        s1 = LDI - startc
+                        nme.Text = Mid(result.Text, startc, s1)
+                        nme.Text = nme.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 14 Then
+                        s1 = LDI - startc
+                        enx = Mid(result.Text, startc, s1)
+                        enxe()
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 15 Then
+                        s1 = LDI - startc
+                        flag.Text = Mid(result.Text, startc, s1)
+                        flag.Text = flag.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    ElseIf c = 16 Then
+                        s1 = LDI - startc
+                        timeon.Text = Mid(result.Text, startc, s1)
+                        timeon.Text = timeon.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    End If
+                    If c = 17 Then
+                        s1 = res - LDI
+                        timeof.Text = Mid(result.Text, startc, s1)
+                        timeof.Text = timeof.Text.Trim
+                        startc = LDI + 1
+                        c = c + 1
+                    End If
                 End If
-                If c = 17 Then
-                    s1 = res - LDI
-                    timeof.Text = Mid(result.Text, startc, s1)
-                    timeof.Text = timeof.Text.Trim
-                    startc = LDI + 1
-                    c = c + 1
-                End If
-            End If
 
-        Next
+            Next
+        Catch
+            MsgBox("IPL Contains some other characters like '#' or any.Please remove it then use.")
+        End Try
     End Sub
 
     ''' <summary>
@@ -514,23 +520,22 @@ Public Class enex
     End Sub
 #Region "button retrieve"
     ''' <summary>
-    ''' Moves every line between an "enex" line and the next "end" line into lst, then deletes those
-    ''' lines from Text1. The header and "end" lines stay in place so FormClosing can write the list
+    ''' Moves every line between the first "enex" line and the next "end" line into lst, then
+    ''' deletes those lines from Text1. The header and "end" lines stay in place so FormClosing can write the list
     ''' back after the header.
     ''' </summary>
     Private Sub Retr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retr.Click
         Dim tops As Integer = 0, lino As String
         Dim ForPos As Boolean = False
+        Dim had As Integer = lst.Items.Count
         For J As Integer = 0 To iplmain.Text1.Lines.Length - 1
             lino = iplmain.Text1.Lines(J)
             If lino = "enex" Then
                 ForPos = True
-                ' Only the last "enex" header seen sets the deletion start, while tops adds up
-                ' lines from every section. The delete therefore assumes Text1 has a single enex
-                ' section.
                 iplmain.Text1.SelectionStart = iplmain.Text1.GetFirstCharIndexFromLine(J + 1)
             ElseIf lino = "end" Then
-                ForPos = False
+                ' The first section's "end" stops the search, so the deletion stays inside it.
+                If ForPos Then Exit For
             Else
                 If ForPos = True Then
                     lst.Items.Add(lino)
@@ -548,7 +553,7 @@ Public Class enex
         If tops = 0 Then
             MsgBox("No Line Found.", MsgBoxStyle.Information)
         Else
-            MsgBox(lst.Items.Count & " Line(s) found." & Environment.NewLine & "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions", MsgBoxStyle.Information)
+            MsgBox(lst.Items.Count - had & " Line(s) found." & Environment.NewLine & "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions", MsgBoxStyle.Information)
             bedit.Enabled = True
             ' The enex section in Text1 is now empty, and its lines exist only in lst until the
             ' form closes.

@@ -53,6 +53,8 @@ Public Class grge
     ''' text, so the fields can be reused to make a new line.
     ''' </summary>
     Private Sub lst_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst.DoubleClick
+        ' A line taken out by Edit lives only in result until OK, so it is not overwritten.
+        If Button7.Text = "OK" Then Exit Sub
         result.Text = lst.SelectedItem
         splitline(result.Text, xcord, ycord, zcord, linex, liney, cubex, cubey, cubez, door, type, nme)
     End Sub

@@ -392,6 +392,10 @@ Public Class iplmain
             Text1.SelectionStart = 0
             Text1.SelectionLength = 0
         Catch
+            ' A file that can't be read leaves the text and its path as they were, so a later Save
+            ' doesn't write this text over the chosen file.
+            MsgBox("IPL not Opened due to some problem, please try again.", 64)
+            Exit Sub
         End Try
         ' Loading the text fired TextChanged and marked it as changed. Reset here so a freshly
         ' opened file counts as saved.

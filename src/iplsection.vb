@@ -73,20 +73,21 @@ Module iplsection
     End Sub
 
     ''' <summary>
-    ''' Collects every line between a header line and the next "end" line, then cuts them out of the
-    ''' main editor. The removal is one block from the line after the last header seen.
+    ''' Collects every line between the first header line and the next "end" line, then cuts them
+    ''' out of the main editor as one block from the line after that header.
     ''' </summary>
     Sub retrieve(ByVal header As String, ByVal lst As ListBox, ByVal bedit As Button, ByVal Retr As Button)
         Dim col As Integer = 0
         Dim found As Boolean = False
         Dim lines() As String = iplmain.Text1.Lines
+        Dim had As Integer = lst.Items.Count
 
         For h = 0 To lines.Length - 1
             If lines(h) = header Then
                 found = True
                 iplmain.Text1.SelectionStart = iplmain.Text1.GetFirstCharIndexFromLine(h + 1)
             ElseIf lines(h) = "end" Then
-                found = False
+                If found Then Exit For
             ElseIf found = True Then
                 lst.Items.Add(lines(h))
                 col = col + Len(lines(h)) + 1
@@ -99,15 +100,15 @@ Module iplsection
         If col = 0 Then
             MsgBox("No Line Found.", MsgBoxStyle.Information)
         Else
-            MsgBox(lst.Items.Count & " Line(s) found." & Environment.NewLine & "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions", MsgBoxStyle.Information)
+            MsgBox(lst.Items.Count - had & " Line(s) found." & Environment.NewLine & "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions", MsgBoxStyle.Information)
             bedit.Enabled = True
             Retr.Enabled = False
         End If
     End Sub
 
     ''' <summary>
-    ''' Writes the list, and a line still pending in result, back after every occurrence of the
-    ''' header in the main editor.
+    ''' Writes the list, and a line still pending in result, back after the first header line in the
+    ''' main editor, where retrieve took the lines from.
     ''' </summary>
     Sub writeback(ByVal header As String, ByVal lst As ListBox, ByVal Button7 As Button, ByVal result As TextBox)
         Dim line As String = ""
@@ -124,7 +125,7 @@ Module iplsection
             line = line + ControlChars.Lf + result.Text
         End If
 
-        iplmain.Text1.Text = iplmain.Text1.Text.Replace(header, header + ControlChars.Cr + line)
+        iplmain.Text1.Text = New Regex("^" & header & "$", RegexOptions.Multiline).Replace(iplmain.Text1.Text, Function(m) header + ControlChars.Cr + line, 1)
     End Sub
 
 End Module

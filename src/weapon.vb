@@ -237,8 +237,8 @@ Public Class weapon
         ' Items are joined with Chr(10) and no trailing separator, and the header is followed by
         ' Chr(13). With an empty list the text still gets "pick" & Chr(13).
         Txt = "pick" & Chr(13) & TxtAdd
-        ' Replace acts on every occurrence of "pick" in the main text, not only the header line.
-        iplmain.Text1.Text = iplmain.Text1.Text.Replace("pick", Txt)
+        ' Only the first "pick" header line gets the lines, where Retrieve took them from.
+        iplmain.Text1.Text = New Regex("^pick$", RegexOptions.Multiline).Replace(iplmain.Text1.Text, Function(m) Txt, 1)
     End Sub
 
 
@@ -253,6 +253,7 @@ Public Class weapon
         Dim package As Integer = 0
         Dim line As String
         Dim enter As Boolean
+        Dim had As Integer = lst.Items.Count
         enter = False
 
         For i As Integer = 0 To iplmain.Text1.Lines.Length - 1
@@ -263,7 +264,8 @@ Public Class weapon
                 ' after the header.
                 iplmain.Text1.SelectionStart = iplmain.Text1.GetFirstCharIndexFromLine(i + 1)
             ElseIf line = "end" Then
-                enter = False
+                ' Only the first "pick" section is taken, so the cut below stays inside it.
+                If enter Then Exit For
             Else
                 If enter Then
                     lst.Items.Add(line)
@@ -282,7 +284,7 @@ Public Class weapon
         If package = 0 Then
             MsgBox("No Line Found.", MsgBoxStyle.Information)
         Else
-            MsgBox(lst.Items.Count & " Line(s) found." & Environment.NewLine & _
+            MsgBox(lst.Items.Count - had & " Line(s) found." & Environment.NewLine & _
             "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions.", MsgBoxStyle.Information)
 
             bedit.Enabled = True
@@ -392,8 +394,8 @@ Public Class weapon
     Public Sub weapn()
 
         ' Each comparison converts wep to a number. If the conversion fails the exception goes to
-        ' the caller, and bedit_Click reports it through its Catch. When no code matches, the
-        ' combo selection is left unchanged.
+        ' the caller, and bedit_Click or lst_DoubleClick reports it through its Catch. When no code
+        ' matches, the combo selection is left unchanged.
         If wep = 26 Then
             id.SelectedIndex = 0
         ElseIf wep = 45 Then
@@ -493,47 +495,53 @@ Public Class weapon
         Dim ctr As Integer
         Dim tmp As String
 
-        ' Loads the fields only. The item stays in the list and Button7 keeps its text, so Add
-        ' Line after this appends a copy.
-        result.Text = lst.SelectedItem
-        Dim vLen As String = Len(result.Text)
+        ' A line taken out by Edit lives only in result until OK, so it is not overwritten.
+        If Button7.Text = "OK" Then Exit Sub
+        Try
+            ' Loads the fields only. The item stays in the list and Button7 keeps its text, so Add
+            ' Line after this appends a copy.
+            result.Text = lst.SelectedItem
+            Dim vLen As String = Len(result.Text)
 
-        For ctr = 1 To CInt(vLen)
-            tmp = Mid(result.Text, ctr, 1)
-            If tmp = "," Then
-                If ftr = 0 Then
-                    wep = Mid(result.Text, 1, ctr)
-                    weapn()
-                    fldStart = ctr + 1
-                    ftr = ftr + 1
-                ElseIf ftr = 1 Then
-                    fldLen = ctr - fldStart
-                    xcord.Text = Mid(result.Text, fldStart, fldLen)
-                    xcord.Text = xcord.Text.Trim()
-                    fldStart = ctr + 1
-                    ftr = ftr + 1
-                ElseIf ftr = 2 Then
-                    fldLen = ctr - fldStart
-                    ycord.Text = Mid(result.Text, fldStart, fldLen)
-                    ycord.Text = ycord.Text.Trim()
-                    fldStart = ctr + 1
-                    ftr = ftr + 1
+            For ctr = 1 To CInt(vLen)
+                tmp = Mid(result.Text, ctr, 1)
+                If tmp = "," Then
+                    If ftr = 0 Then
+                        wep = Mid(result.Text, 1, ctr)
+                        weapn()
+                        fldStart = ctr + 1
+                        ftr = ftr + 1
+                    ElseIf ftr = 1 Then
+                        fldLen = ctr - fldStart
+                        xcord.Text = Mid(result.Text, fldStart, fldLen)
+                        xcord.Text = xcord.Text.Trim()
+                        fldStart = ctr + 1
+                        ftr = ftr + 1
+                    ElseIf ftr = 2 Then
+                        fldLen = ctr - fldStart
+                        ycord.Text = Mid(result.Text, fldStart, fldLen)
+                        ycord.Text = ycord.Text.Trim()
+                        fldStart = ctr + 1
+                        ftr = ftr + 1
+
+                    End If
+
+                    If ftr = 3 Then
+
+                        fldLen = CInt(vLen - ctr)
+                        zcord.Text = Mid(result.Text, fldStart, fldLen)
+                        zcord.Text = zcord.Text.Trim()
+                        fldStart = ctr + 1
+                        ftr = ftr + 1
+
+                    End If
 
                 End If
 
-                If ftr = 3 Then
-
-                    fldLen = CInt(vLen - ctr)
-                    zcord.Text = Mid(result.Text, fldStart, fldLen)
-                    zcord.Text = zcord.Text.Trim()
-                    fldStart = ctr + 1
-                    ftr = ftr + 1
-
-                End If
-
-            End If
-
-        Next
+            Next
+        Catch
+            MsgBox("IPL Contains some other characters like '#' or any.Please remove it then use.")
+        End Try
     End Sub
 
     Private Sub lst_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst.SelectedIndexChanged

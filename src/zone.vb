@@ -138,9 +138,8 @@ Public Class zone
         ' With no collected lines and no pending edit this is still "zone" plus a carriage return.
         fillvalue = "zone" + ControlChars.Cr + line
 
-        ' Every occurrence of the text "zone" in the main editor gets the collected lines inserted
-        ' right after it.
-        iplmain.Text1.Text = iplmain.Text1.Text.Replace("zone", fillvalue)
+        ' Only the first "zone" header line gets the collected lines, where Retrieve took them from.
+        iplmain.Text1.Text = New Regex("^zone$", RegexOptions.Multiline).Replace(iplmain.Text1.Text, Function(m) fillvalue, 1)
 
     End Sub
 
@@ -171,13 +170,14 @@ Public Class zone
     End Sub
 
     ''' <summary>
-    ''' Collects every line between a "zone" line and the next "end" line, then cuts them out of the
-    ''' main editor.
+    ''' Collects every line between the first "zone" line and the next "end" line, then cuts them out
+    ''' of the main editor.
     ''' </summary>
     Private Sub Retr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retr.Click
         Dim col As Integer = 0
         Dim found As Boolean = False
         Dim line_text As String
+        Dim had As Integer = lst.Items.Count
 
         For h = 0 To iplmain.Text1.Lines.Length - 1
 
@@ -187,12 +187,13 @@ Public Class zone
 
                 found = True
 
-                ' Removal starts at the line after the last "zone" header seen.
+                ' Removal starts at the line after the "zone" header.
                 iplmain.Text1.SelectionStart = iplmain.Text1.GetFirstCharIndexFromLine(h + 1)
 
             ElseIf line_text = "end" Then
 
-                found = False
+                ' The first section's "end" stops the search, so later sections stay as they are.
+                If found Then Exit For
 
             ElseIf found = True Then
 
@@ -204,8 +205,8 @@ Public Class zone
             End If
         Next
 
-        ' This removes col characters as one block, so it matches only when the collected lines
-        ' sit directly after the header.
+        ' The collected lines sit directly after the header, so they go as one block of col
+        ' characters.
         iplmain.Text1.SelectionLength = col
         iplmain.Text1.SelectedText = ""
 
@@ -216,7 +217,7 @@ Public Class zone
         Else
 
 
-            MsgBox(lst.Items.Count & " Line(s) found." & Environment.NewLine & "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions", MsgBoxStyle.Information)
+            MsgBox(lst.Items.Count - had & " Line(s) found." & Environment.NewLine & "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions", MsgBoxStyle.Information)
             bedit.Enabled = True
             ' Retrieve is switched off so the same lines cannot be pulled into the list twice.
             Retr.Enabled = False
@@ -334,6 +335,8 @@ Public Class zone
     ''' fields can be reused to make a new line.
     ''' </summary>
     Private Sub lst_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst.DoubleClick
+        ' A line taken out by Edit lives only in result until OK, so it is not overwritten.
+        If Button7.Text = "OK" Then Exit Sub
 
         ' With nothing selected this sets result to an empty string and the loop does not run.
         result.Text = lst.SelectedItem

@@ -39,15 +39,18 @@ Public Class EnexTests
     End Sub
 
     <Fact>
-    Public Sub RetrievePullsTheEnexLinesOutOfTheMainText()
+    Public Sub RetrievePullsTheEnexLinesOutOfTheMainTextAndExitPutsThemBack()
         Run(Sub()
-                Forms.iplmain.Text1.Text = "enex" & vbLf & Line & vbLf & "end" & vbLf & "pick" & vbLf & "end"
+                Dim text = "enex" & vbLf & Line & vbLf & "end" & vbLf & "# enex" & vbLf & "enex" & vbLf & "B" & vbLf & "end"
+                Forms.iplmain.Text1.Text = text
                 Dim n = Forms.enex
                 n.Show()
                 Answer("OK")
                 n.Retr.PerformClick()
                 Assert.Equal({Line}, n.lst.Items.Cast(Of String)())
-                Assert.Equal({"enex", "end", "pick", "end"}, Forms.iplmain.Text1.Lines)
+                Assert.Equal({"enex", "end", "# enex", "enex", "B", "end"}, Forms.iplmain.Text1.Lines)
+                n.Close()
+                Assert.Equal(text, Forms.iplmain.Text1.Text)
             End Sub)
     End Sub
 
@@ -91,6 +94,16 @@ Public Class EnexTests
                 Raise(n.lst, "OnDoubleClick", EventArgs.Empty)
                 Assert.Equal("x", n.nme.Text)
                 Assert.Equal(1, n.lst.Items.Count)
+                n.lst.Items.Add(Line.Replace("90", "y"))
+                n.lst.SelectedIndex = 1
+                Answer("OK")
+                Raise(n.lst, "OnDoubleClick", EventArgs.Empty)
+                n.lst.SelectedIndex = 0
+                n.bedit.PerformClick()
+                n.lst.SelectedIndex = 0
+                Raise(n.lst, "OnDoubleClick", EventArgs.Empty)
+                n.Button7.PerformClick()
+                Assert.Equal({Line.Replace("90", "y"), Line}, n.lst.Items.Cast(Of String)())
             End Sub)
     End Sub
 

@@ -63,7 +63,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub OpenLoadsTheFileShowsItsPathAndCountsAsSaved()
+    Public Sub OpenLoadsTheFileShowsItsPathAndCountsAsSaved_AnUnreadableFileChangesNothing()
         Run(Sub()
                 Dim m = Forms.iplmain
                 Dim path = NewPath()
@@ -75,6 +75,13 @@ Public Class MainWindowTests
                 Assert.Equal(path, m.lblmsg.Text)
                 Assert.False(m.savechk)
                 Assert.True(m.MenuItem7.Enabled)
+                Using locked As New IO.FileStream(NewPath(), IO.FileMode.CreateNew, IO.FileAccess.Write, IO.FileShare.None)
+                    m.Open.FileName = locked.Name
+                    Answer("Open", "OK")
+                    m.OpenToolStripMenuItem.PerformClick()
+                End Using
+                Assert.Equal({"zone", "end"}, m.Text1.Lines)
+                Assert.Equal(path, m.lblmsg.Text)
             End Sub)
     End Sub
 

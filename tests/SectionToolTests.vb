@@ -53,16 +53,19 @@ Public MustInherit Class SectionToolTests
     End Sub
 
     <Fact>
-    Public Sub RetrievePullsTheSectionLinesOutOfTheMainText()
+    Public Sub RetrievePullsTheSectionLinesOutOfTheMainTextAndExitPutsThemBack()
         Run(Sub()
-                Forms.iplmain.Text1.Text = "inst" & vbLf & "end" & vbLf & header & vbLf & line & vbLf & line & vbLf & "end"
+                Dim text = "# " & header & vbLf & header & vbLf & line & vbLf & line & vbLf & "end" & vbLf & header & vbLf & "0" & vbLf & "end"
+                Forms.iplmain.Text1.Text = text
                 tool().Show()
                 Answer("OK")
                 Click("Retr")
                 Assert.Equal({line, line}, Items())
-                Assert.Equal({"inst", "end", header, "end"}, Forms.iplmain.Text1.Lines)
+                Assert.Equal({"# " & header, header, "end", header, "0", "end"}, Forms.iplmain.Text1.Lines)
                 Assert.False(Control(Of Button)("Retr").Enabled)
                 Assert.True(Control(Of Button)("bedit").Enabled)
+                Click("Button2")
+                Assert.Equal(text, Forms.iplmain.Text1.Text)
             End Sub)
     End Sub
 
@@ -109,6 +112,12 @@ Public MustInherit Class SectionToolTests
                 Assert.Equal(values, boxes().Select(Function(b) b.Text))
                 Assert.Equal({line}, Items())
                 Assert.Equal("Add Line", Control(Of Button)("Button7").Text)
+                Control(Of ListBox)("lst").Items.Add("0")
+                Click("bedit")
+                Control(Of ListBox)("lst").SelectedIndex = 0
+                Raise(Control(Of ListBox)("lst"), "OnDoubleClick", EventArgs.Empty)
+                Click("Button7")
+                Assert.Equal({"0", line}, Items())
             End Sub)
     End Sub
 

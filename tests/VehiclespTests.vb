@@ -95,13 +95,14 @@ Public Class VehiclespTests
     End Sub
 
     <Fact>
-    Public Sub EditOfALineWithALetterForTheModelSaysSoAndKeepsIt()
+    Public Sub EditOrDoubleClickOfALineWithALetterForTheModelSaysSoAndKeepsIt()
         Run(Sub()
                 Dim v = WithALine()
                 v.lst.Items(0) = Line.Replace("445", "A")
                 v.lst.SelectedIndex = 0
-                Answer("OK")
+                Answer("OK", "OK")
                 v.bedit.PerformClick()
+                Raise(v.lst, "OnDoubleClick", EventArgs.Empty)
                 Assert.Equal(1, v.lst.Items.Count)
                 Assert.Equal("Add Line", v.Button7.Text)
             End Sub)
@@ -127,6 +128,12 @@ Public Class VehiclespTests
                 Raise(v.lst, "OnDoubleClick", EventArgs.Empty)
                 Assert.Equal("Admiral", v.id.SelectedItem)
                 Assert.Equal(1, v.lst.Items.Count)
+                v.lst.Items.Add("0")
+                v.bedit.PerformClick()
+                v.lst.SelectedIndex = 0
+                Raise(v.lst, "OnDoubleClick", EventArgs.Empty)
+                v.Button7.PerformClick()
+                Assert.Equal({"0", Line}, v.lst.Items.Cast(Of String)())
             End Sub)
     End Sub
 

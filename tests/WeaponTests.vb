@@ -30,15 +30,17 @@ Public Class WeaponTests
     <Fact>
     Public Sub RetrievePullsThePickLinesOutOfTheMainText()
         Run(Sub()
-                Forms.iplmain.Text1.Text = "pick" & vbLf & "26, 1, 2, 3" & vbLf & "45, 4, 5, 6" & vbLf & "end" & vbLf & "cars" & vbLf & "end"
+                Forms.iplmain.Text1.Text = "pick" & vbLf & "26, 1, 2, 3" & vbLf & "45, 4, 5, 6" & vbLf & "end" & vbLf & "cars" & vbLf & "end" & vbLf & "pick" & vbLf & "10, 7, 8, 9" & vbLf & "end"
                 Dim w = Forms.weapon
                 w.Show()
                 Answer("OK")
                 w.Retr.PerformClick()
                 Assert.Equal({"26, 1, 2, 3", "45, 4, 5, 6"}, w.lst.Items.Cast(Of String)())
-                Assert.Equal({"pick", "end", "cars", "end"}, Forms.iplmain.Text1.Lines)
+                Assert.Equal({"pick", "end", "cars", "end", "pick", "10, 7, 8, 9", "end"}, Forms.iplmain.Text1.Lines)
                 Assert.False(w.Retr.Enabled)
                 Assert.True(w.bedit.Enabled)
+                w.Close()
+                Assert.Equal({"pick", "26, 1, 2, 3", "45, 4, 5, 6", "end", "cars", "end", "pick", "10, 7, 8, 9", "end"}, Forms.iplmain.Text1.Lines)
             End Sub)
     End Sub
 
@@ -100,6 +102,16 @@ Public Class WeaponTests
                 Assert.Equal("1.5", w.xcord.Text)
                 Assert.Equal(1, w.lst.Items.Count)
                 Assert.Equal("Add Line", w.Button7.Text)
+                w.lst.Items.Add("#26, 1, 2, 3")
+                w.lst.SelectedIndex = 1
+                Answer("OK")
+                Raise(w.lst, "OnDoubleClick", EventArgs.Empty)
+                w.lst.SelectedIndex = 0
+                w.bedit.PerformClick()
+                w.lst.SelectedIndex = 0
+                Raise(w.lst, "OnDoubleClick", EventArgs.Empty)
+                w.Button7.PerformClick()
+                Assert.Equal({"#26, 1, 2, 3", "26, 1.5, -2, 3"}, w.lst.Items.Cast(Of String)())
             End Sub)
     End Sub
 

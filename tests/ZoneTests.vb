@@ -31,16 +31,19 @@ Public Class ZoneTests
     End Sub
 
     <Fact>
-    Public Sub RetrievePullsTheZoneLinesOutOfTheMainText()
+    Public Sub RetrievePullsTheZoneLinesOutOfTheMainTextAndExitPutsThemBack()
         Run(Sub()
-                Forms.iplmain.Text1.Text = "pick" & vbLf & "end" & vbLf & "zone" & vbLf & Line & vbLf & "end"
+                Dim text = "# zones" & vbLf & "zone" & vbLf & Line & vbLf & "end" & vbLf & "zone" & vbLf & "B" & vbLf & "end"
+                Forms.iplmain.Text1.Text = text
                 Dim z = Forms.zone
                 z.Show()
                 Answer("OK")
                 z.Retr.PerformClick()
                 Assert.Equal({Line}, z.lst.Items.Cast(Of String)())
-                Assert.Equal({"pick", "end", "zone", "end"}, Forms.iplmain.Text1.Lines)
+                Assert.Equal({"# zones", "zone", "end", "zone", "B", "end"}, Forms.iplmain.Text1.Lines)
                 Assert.False(z.Retr.Enabled)
+                z.Close()
+                Assert.Equal(text, Forms.iplmain.Text1.Text)
             End Sub)
     End Sub
 
@@ -96,6 +99,12 @@ Public Class ZoneTests
                 Raise(z.lst, "OnDoubleClick", EventArgs.Empty)
                 Assert.Equal({"ENOS_BMX", "Bmfit"}, {z.cusname.Text, z.gxtname.Text})
                 Assert.Equal(1, z.lst.Items.Count)
+                z.lst.Items.Add("B")
+                z.bedit.PerformClick()
+                z.lst.SelectedIndex = 0
+                Raise(z.lst, "OnDoubleClick", EventArgs.Empty)
+                z.Button7.PerformClick()
+                Assert.Equal({"B", Line}, z.lst.Items.Cast(Of String)())
             End Sub)
     End Sub
 
