@@ -521,8 +521,8 @@ Public Class enex
 #Region "button retrieve"
     ''' <summary>
     ''' Moves every line between the first "enex" line and the next "end" line into lst, then
-    ''' deletes those lines from Text1. The header and "end" lines stay in place so FormClosing can write the list
-    ''' back after the header.
+    ''' deletes those lines from Text1. The header and "end" lines stay in place so FormClosing can
+    ''' write the list back after the header.
     ''' </summary>
     Private Sub Retr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retr.Click
         Dim tops As Integer = 0, lino As String

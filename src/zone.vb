@@ -170,8 +170,8 @@ Public Class zone
     End Sub
 
     ''' <summary>
-    ''' Collects every line between the first "zone" line and the next "end" line, then cuts them out
-    ''' of the main editor.
+    ''' Collects every line between the first "zone" line and the next "end" line, then cuts them
+    ''' out of the main editor.
     ''' </summary>
     Private Sub Retr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retr.Click
         Dim col As Integer = 0
