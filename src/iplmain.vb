@@ -8,7 +8,7 @@ Public Class iplmain
     ''' instead of returning. The prompt clears it again when that save did not end the program,
     ''' so a later save returns as usual.
     ''' </summary>
-    Private checks As Boolean = False
+    Private closing As Boolean = False
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         weapon.Show()
     End Sub
@@ -39,7 +39,7 @@ Public Class iplmain
     ''' </summary>
     Private Sub hweap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hweap.Click
         MsgBox("Its used to creates permanent weapon pickups.")
-        MsgBox("No limit, 0% Unknown.", 64, "STATUS")
+        MsgBox("No limit, 0% Unknown.", MsgBoxStyle.Information, "STATUS")
         haudio.Visible = False
         hweap.Visible = False
         hvehicles.Visible = False
@@ -52,7 +52,7 @@ Public Class iplmain
     End Sub
     Private Sub hvehicles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hvehicles.Click
         MsgBox("Its used to creates permanent vehicles placed.")
-        MsgBox("No limit, 5% Unknown.", 64, "STATUS")
+        MsgBox("No limit, 5% Unknown.", MsgBoxStyle.Information, "STATUS")
         haudio.Visible = False
         hweap.Visible = False
         hvehicles.Visible = False
@@ -65,7 +65,7 @@ Public Class iplmain
     End Sub
     Private Sub hcull_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hcull.Click
         MsgBox("Its used to creates Rainfree zones, Wastefree zones, Map reflections, TV screens, and Temporary camera movements.")
-        MsgBox("For limit, check yourself, 0% Unknown.", 64, "STATUS")
+        MsgBox("For limit, check yourself, 0% Unknown.", MsgBoxStyle.Information, "STATUS")
         haudio.Visible = False
         hweap.Visible = False
         hvehicles.Visible = False
@@ -78,7 +78,7 @@ Public Class iplmain
     End Sub
     Private Sub hzone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hzone.Click
         MsgBox("Zone is created like cube and as you enter that place ,then the name of the zone will be appears left-down of the screen in game.For name you must add a entry in gxt file and write the zone name in entry.Zone wont work if there is already original zone(which all are in ''info.zon'') is located at that place.There is also a limit for zone in SA that you can add only one zone.")
-        MsgBox("Limited, 0% Unknown.", 64, "STATUS")
+        MsgBox("Limited, 0% Unknown.", MsgBoxStyle.Information, "STATUS")
         haudio.Visible = False
         hweap.Visible = False
         hvehicles.Visible = False
@@ -91,7 +91,7 @@ Public Class iplmain
     End Sub
     Private Sub henex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles henex.Click
         MsgBox("Its used to teleport CJ to any other place.")
-        MsgBox("For limit, check yourself, 10% Unknown.", 64, "STATUS")
+        MsgBox("For limit, check yourself, 10% Unknown.", MsgBoxStyle.Information, "STATUS")
         haudio.Visible = False
         hweap.Visible = False
         hvehicles.Visible = False
@@ -104,7 +104,7 @@ Public Class iplmain
     End Sub
     Private Sub hgarage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hgarage.Click
         MsgBox("Its used to create garages, There is also a limit for garages in SA that you can add only one garage. If you want to add 2 or more garages then you must delete garages which all are in original IPLs.")
-        MsgBox("Limited, 0% Unknown.", 64, "STATUS")
+        MsgBox("Limited, 0% Unknown.", MsgBoxStyle.Information, "STATUS")
         haudio.Visible = False
         hweap.Visible = False
         hvehicles.Visible = False
@@ -128,7 +128,7 @@ Public Class iplmain
     End Sub
     Private Sub haudio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles haudio.Click
         MsgBox("Its used to creates an audio if you enter the zone.")
-        MsgBox("For limit check yourself, 0% Unknown.", 64, "STATUS")
+        MsgBox("For limit check yourself, 0% Unknown.", MsgBoxStyle.Information, "STATUS")
         haudio.Visible = False
         hweap.Visible = False
         hvehicles.Visible = False
@@ -192,7 +192,7 @@ Public Class iplmain
 
                     ' End stops the program here, so the savechk reset and title update below only
                     ' run for saves not started from the close prompt.
-                    If checks = True Then
+                    If closing = True Then
                         End
                     End If
                     savechk = False
@@ -214,7 +214,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If checks = True Then
+                    If closing = True Then
                         End
                     End If
                     savechk = False
@@ -228,7 +228,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If checks = True Then
+                    If closing = True Then
                         End
                     End If
                     savechk = False
@@ -241,7 +241,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If checks = True Then
+                    If closing = True Then
                         End
                     End If
                     savechk = False
@@ -254,7 +254,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If checks = True Then
+                    If closing = True Then
                         End
                     End If
                     savechk = False
@@ -270,7 +270,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If checks = True Then
+                    If closing = True Then
                         End
                     End If
                     savechk = False
@@ -280,7 +280,7 @@ Public Class iplmain
             End If
         Catch
             ' The result stays False and savechk stays True, so a close in progress is cancelled.
-            MsgBox("IPL not Saved due to some problem, please try again.", 64)
+            MsgBox("IPL not Saved due to some problem, please try again.", MsgBoxStyle.Information)
         End Try
     End Function
     ''' <summary>
@@ -292,14 +292,14 @@ Public Class iplmain
             Select Case MessageBox.Show("The file has changed. Do you want to save changes?", "IPL HELPER", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case Windows.Forms.DialogResult.Yes
                     ' This must be set before SaveFile so that a successful save ends the program.
-                    checks = True
+                    closing = True
                     ' Hidden first because End skips the normal close, and the tray icon would
                     ' otherwise stay in the notification area.
                     NIcon.Visible = False
                     ' Still running here means the save did not finish, so the close is called off
                     ' and the tray icon comes back.
                     SaveFile()
-                    checks = False
+                    closing = False
                     NIcon.Visible = True
                     Return False
                 Case Windows.Forms.DialogResult.No
@@ -365,7 +365,7 @@ Public Class iplmain
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
         Call saveas()
     End Sub
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub iplmain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' A False result means the user cancelled or the save did not finish, so the window stays
         ' open.
         If checkUnSavedData() = False Then
@@ -394,7 +394,7 @@ Public Class iplmain
         Catch
             ' A file that can't be read leaves the text and its path as they were, so a later Save
             ' doesn't write this text over the chosen file.
-            MsgBox("IPL not Opened due to some problem, please try again.", 64)
+            MsgBox("IPL not Opened due to some problem, please try again.", MsgBoxStyle.Information)
             Exit Sub
         End Try
         ' Loading the text fired TextChanged and marked it as changed. Reset here so a freshly
@@ -412,8 +412,8 @@ Public Class iplmain
         Me.Text = "IPL Helper - " & Mid(Open.FileName, Start + 1, Open.FileName.Length - Start)
     End Sub
     ''' <summary>
-    ''' Always asks for a path and makes it the current file. Unlike SaveFile, it ignores checks and
-    ''' never ends the program.
+    ''' Always asks for a path and makes it the current file. Unlike SaveFile, it ignores closing
+    ''' and never ends the program.
     ''' </summary>
     Public Sub saveas()
         Dim writer As System.IO.StreamWriter
@@ -500,17 +500,17 @@ Public Class iplmain
 "GTAForums.com » GTA Modding » Editing Discussion » Maps » IPL Definitions")
         audio.Show()
     End Sub
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cut.Click
+    Private Sub cut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cut.Click
         Text1.Cut()
         ' Paste is disabled in the designer and is enabled only after a cut or copy here. It then
         ' stays enabled.
         paste.Enabled = True
     End Sub
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copy.Click
+    Private Sub copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copy.Click
         Text1.Copy()
         paste.Enabled = True
     End Sub
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paste.Click
+    Private Sub paste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paste.Click
         Text1.Paste()
     End Sub
     Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sall.Click
