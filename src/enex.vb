@@ -1,10 +1,9 @@
 Public Class enex
     ''' <summary>
-    ''' enx and rotex receive field text through implicit conversion to Integer, for use by enxe and
-    ''' roationex.
+    ''' skycode and rotex receive field text through implicit conversion to Integer, for use by
+    ''' selectsky and rotationex.
     ''' </summary>
-    Dim enx As Integer
-    Dim rote As Integer
+    Dim skycode As Integer
     Dim rotex As Integer
     Dim nmbr As Integer
     Dim nmbre As Integer
@@ -17,27 +16,27 @@ Public Class enex
     ''' entry: the header's own line break, left in place by Retr_Click, separates it from "end".
     ''' </summary>
     Private Sub enex_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim str1 As String = ""
-        Dim s As String, ji As Integer
-        s = ""
+        Dim fillvalue As String = ""
+        Dim line As String, h As Integer
+        line = ""
 
-        For ji = 0 To lst.Items.Count - 1
-            If ji = lst.Items.Count - 1 Then
-                s = s + lst.Items.Item(ji)
+        For h = 0 To lst.Items.Count - 1
+            If h = lst.Items.Count - 1 Then
+                line = line + lst.Items.Item(h)
             Else
-                s = s + lst.Items.Item(ji) & Chr(10)
+                line = line + lst.Items.Item(h) & Chr(10)
             End If
         Next
         ' "OK" means a line was taken out of lst by bedit_Click and not yet re-added. Appending
         ' result.Text keeps that line from being lost on close.
         If Button7.Text = "OK" Then
-            s = s + Chr(10) + result.Text
+            line = line + Chr(10) + result.Text
         End If
         ' A carriage return, not Chr(10), goes between the header and the first line. With an
-        ' empty list, str1 is just "enex" followed by that carriage return.
-        str1 = "enex" + Chr(13) + s
+        ' empty list, fillvalue is just "enex" followed by that carriage return.
+        fillvalue = "enex" + Chr(13) + line
         ' Only the first "enex" header line gets the list, where Retr_Click took it from.
-        iplmain.Text1.Text = New Regex("^enex$", RegexOptions.Multiline).Replace(iplmain.Text1.Text, Function(m) str1, 1)
+        iplmain.Text1.Text = New Regex("^enex$", RegexOptions.Multiline).Replace(iplmain.Text1.Text, Function(m) fillvalue, 1)
 
     End Sub
 
@@ -61,7 +60,7 @@ Public Class enex
     ''' Maps the rexit index to a rotation picture. Index 4 ("Other") shows rexittxt, which switches
     ''' Button1_Click to the typed rotation. No selection (-1) changes nothing.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rexit.SelectedIndexChanged
+    Private Sub rexit_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rexit.SelectedIndexChanged
         If rexit.SelectedIndex = 2 Then
             PictureBox8.Visible = True
             PictureBox7.Visible = False
@@ -111,7 +110,7 @@ Public Class enex
         If renttxt.Visible = True And rexittxt.Visible = True Then
             ' sky.Sorted is True, so each index names an item by its alphabetical position.
             ' Renaming or adding an item shifts which code it writes. This index-to-code table
-            ' must stay the inverse of enxe. With no sky item selected, no branch matches and
+            ' must stay the inverse of selectsky. With no sky item selected, no branch matches and
             ' result keeps its earlier text.
             If sky.SelectedIndex = 0 Then
                 ' Parsing skips the literal 8, so an edited line always comes back with 8 in that
@@ -336,7 +335,7 @@ Public Class enex
     ''' the edited line. Both append to the end of lst, not to the line's old position. The counters
     ''' only feed lblmsg and are never reset while the form is open.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' result stays empty until Make runs with a sky item chosen, so this stops a blank line
         ' from being added.
         If result.Text = "" Then
@@ -390,114 +389,114 @@ Public Class enex
         If Button7.Text = "OK" Then Exit Sub
         Try
             result.Text = lst.SelectedItem
-            Dim res As String = Len(result.Text), startc, LDI As Integer, c As Integer
-            Dim s As String, s1 As Integer
-            For LDI = 1 To res Step 1
-                s = Mid(result.Text, LDI, 1)
+            Dim vLen As Integer = Len(result.Text), fldStart, ctr As Integer, c As Integer
+            Dim s As String, fldLen As Integer
+            For ctr = 1 To vLen Step 1
+                s = Mid(result.Text, ctr, 1)
                 If s = "," Then
                     If c = 0 Then
-                        xcord.Text = Mid(result.Text, 1, LDI - 1)
-                        startc = LDI + 1
+                        xcord.Text = Mid(result.Text, 1, ctr - 1)
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 1 Then
-                        s1 = LDI - startc
-                        ycord.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        ycord.Text = Mid(result.Text, fldStart, fldLen)
                         ycord.Text = ycord.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 2 Then
-                        s1 = LDI - startc
-                        zcord.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        zcord.Text = Mid(result.Text, fldStart, fldLen)
                         zcord.Text = zcord.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 3 Then
-                        s1 = LDI - startc
-                        renttxt.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        renttxt.Text = Mid(result.Text, fldStart, fldLen)
                         renttxt.Text = renttxt.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 4 Then
-                        s1 = LDI - startc
-                        radentx.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        radentx.Text = Mid(result.Text, fldStart, fldLen)
                         radentx.Text = radentx.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 5 Then
-                        s1 = LDI - startc
-                        radenty.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        radenty.Text = Mid(result.Text, fldStart, fldLen)
                         radenty.Text = radenty.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 6 Then
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 7 Then
-                        s1 = LDI - startc
-                        xcord1.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        xcord1.Text = Mid(result.Text, fldStart, fldLen)
                         xcord1.Text = xcord1.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 8 Then
-                        s1 = LDI - startc
-                        ycord1.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        ycord1.Text = Mid(result.Text, fldStart, fldLen)
                         ycord1.Text = ycord1.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 9 Then
-                        s1 = LDI - startc
-                        zcord1.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        zcord1.Text = Mid(result.Text, fldStart, fldLen)
                         zcord1.Text = zcord1.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 10 Then
-                        s1 = LDI - startc
-                        rotex = Mid(result.Text, startc, s1)
-                        roationex()
-                        startc = LDI + 1
+                        fldLen = ctr - fldStart
+                        rotex = Mid(result.Text, fldStart, fldLen)
+                        rotationex()
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 11 Then
-                        s1 = LDI - startc
-                        tno.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        tno.Text = Mid(result.Text, fldStart, fldLen)
                         tno.Text = tno.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 12 Then
-                        s1 = LDI - startc
-                        type.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        type.Text = Mid(result.Text, fldStart, fldLen)
                         type.Text = type.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 13 Then
-                        s1 = LDI - startc
-                        nme.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        nme.Text = Mid(result.Text, fldStart, fldLen)
                         nme.Text = nme.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 14 Then
-                        s1 = LDI - startc
-                        enx = Mid(result.Text, startc, s1)
-                        enxe()
-                        startc = LDI + 1
+                        fldLen = ctr - fldStart
+                        skycode = Mid(result.Text, fldStart, fldLen)
+                        selectsky()
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 15 Then
-                        s1 = LDI - startc
-                        flag.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        flag.Text = Mid(result.Text, fldStart, fldLen)
                         flag.Text = flag.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 16 Then
-                        s1 = LDI - startc
-                        timeon.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        timeon.Text = Mid(result.Text, fldStart, fldLen)
                         timeon.Text = timeon.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     End If
                     If c = 17 Then
-                        s1 = res - LDI
-                        timeof.Text = Mid(result.Text, startc, s1)
+                        fldLen = vLen - ctr
+                        timeof.Text = Mid(result.Text, fldStart, fldLen)
                         timeof.Text = timeof.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     End If
                 End If
@@ -525,32 +524,32 @@ Public Class enex
     ''' write the list back after the header.
     ''' </summary>
     Private Sub Retr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retr.Click
-        Dim tops As Integer = 0, lino As String
-        Dim ForPos As Boolean = False
+        Dim span As Integer = 0, line As String
+        Dim found As Boolean = False
         Dim had As Integer = lst.Items.Count
         For J As Integer = 0 To iplmain.Text1.Lines.Length - 1
-            lino = iplmain.Text1.Lines(J)
-            If lino = "enex" Then
-                ForPos = True
+            line = iplmain.Text1.Lines(J)
+            If line = "enex" Then
+                found = True
                 iplmain.Text1.SelectionStart = iplmain.Text1.GetFirstCharIndexFromLine(J + 1)
-            ElseIf lino = "end" Then
+            ElseIf line = "end" Then
                 ' The first section's "end" stops the search, so the deletion stays inside it.
-                If ForPos Then Exit For
+                If found Then Exit For
             Else
-                If ForPos = True Then
-                    lst.Items.Add(lino)
+                If found = True Then
+                    lst.Items.Add(line)
                     ' The +1 counts one character per line break, so the deleted span matches the
                     ' removed lines only when each line ends in a single character. Example: lines
-                    ' "a, b" and "c" give tops = (4 + 1) + (1 + 1) = 7.
-                    tops = tops + Len(lino) + 1
+                    ' "a, b" and "c" give span = (4 + 1) + (1 + 1) = 7.
+                    span = span + Len(line) + 1
                 End If
             End If
         Next
-        iplmain.Text1.SelectionLength = tops
+        iplmain.Text1.SelectionLength = span
         iplmain.Text1.SelectedText = ""
-        ' tops is zero when there is no header or the section holds no lines. SelectionLength is
+        ' span is zero when there is no header or the section holds no lines. SelectionLength is
         ' then zero and nothing is deleted.
-        If tops = 0 Then
+        If span = 0 Then
             MsgBox("No Line Found.", MsgBoxStyle.Information)
         Else
             MsgBox(lst.Items.Count - had & " Line(s) found." & Environment.NewLine & "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions", MsgBoxStyle.Information)
@@ -576,134 +575,134 @@ Public Class enex
                 Exit Sub
             End If
             result.Text = lst.SelectedItem
-            Dim res As String = Len(result.Text), startc, LDI As Integer, c As Integer
-            Dim s As String, s1 As Integer
+            Dim vLen As Integer = Len(result.Text), fldStart, ctr As Integer, c As Integer
+            Dim s As String, fldLen As Integer
             ' Fields are split on every comma, so a comma inside any field shifts all later fields
             ' by one.
-            For LDI = 1 To res Step 1
-                s = Mid(result.Text, LDI, 1)
+            For ctr = 1 To vLen Step 1
+                s = Mid(result.Text, ctr, 1)
                 If s = "," Then
                     If c = 0 Then
                         ' The first field is taken without Trim. Every other field is trimmed of
                         ' the space written after each comma.
-                        xcord.Text = Mid(result.Text, 1, LDI - 1)
-                        startc = LDI + 1
+                        xcord.Text = Mid(result.Text, 1, ctr - 1)
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 1 Then
-                        s1 = LDI - startc
-                        ycord.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        ycord.Text = Mid(result.Text, fldStart, fldLen)
                         ycord.Text = ycord.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 2 Then
-                        s1 = LDI - startc
-                        zcord.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        zcord.Text = Mid(result.Text, fldStart, fldLen)
                         zcord.Text = zcord.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 3 Then
-                        s1 = LDI - startc
-                        renttxt.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        renttxt.Text = Mid(result.Text, fldStart, fldLen)
                         renttxt.Text = renttxt.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 4 Then
-                        s1 = LDI - startc
-                        radentx.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        radentx.Text = Mid(result.Text, fldStart, fldLen)
                         radentx.Text = radentx.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 5 Then
-                        s1 = LDI - startc
-                        radenty.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        radenty.Text = Mid(result.Text, fldStart, fldLen)
                         radenty.Text = radenty.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 6 Then
                         ' The seventh field, always written as 8 by Button1_Click, is skipped
                         ' rather than read.
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 7 Then
-                        s1 = LDI - startc
-                        xcord1.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        xcord1.Text = Mid(result.Text, fldStart, fldLen)
                         xcord1.Text = xcord1.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 8 Then
-                        s1 = LDI - startc
-                        ycord1.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        ycord1.Text = Mid(result.Text, fldStart, fldLen)
                         ycord1.Text = ycord1.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 9 Then
-                        s1 = LDI - startc
-                        zcord1.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        zcord1.Text = Mid(result.Text, fldStart, fldLen)
                         zcord1.Text = zcord1.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 10 Then
-                        s1 = LDI - startc
+                        fldLen = ctr - fldStart
                         ' Assigning text to an Integer converts it: " 90" gives 90, and
                         ' non-numeric text throws into the Catch.
-                        rotex = Mid(result.Text, startc, s1)
-                        roationex()
-                        startc = LDI + 1
+                        rotex = Mid(result.Text, fldStart, fldLen)
+                        rotationex()
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 11 Then
-                        s1 = LDI - startc
-                        tno.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        tno.Text = Mid(result.Text, fldStart, fldLen)
                         tno.Text = tno.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 12 Then
-                        s1 = LDI - startc
-                        type.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        type.Text = Mid(result.Text, fldStart, fldLen)
                         type.Text = type.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 13 Then
-                        s1 = LDI - startc
-                        nme.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        nme.Text = Mid(result.Text, fldStart, fldLen)
                         nme.Text = nme.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 14 Then
-                        s1 = LDI - startc
-                        enx = Mid(result.Text, startc, s1)
-                        enxe()
-                        startc = LDI + 1
+                        fldLen = ctr - fldStart
+                        skycode = Mid(result.Text, fldStart, fldLen)
+                        selectsky()
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 15 Then
-                        s1 = LDI - startc
-                        flag.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        flag.Text = Mid(result.Text, fldStart, fldLen)
                         flag.Text = flag.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     ElseIf c = 16 Then
-                        s1 = LDI - startc
-                        timeon.Text = Mid(result.Text, startc, s1)
+                        fldLen = ctr - fldStart
+                        timeon.Text = Mid(result.Text, fldStart, fldLen)
                         timeon.Text = timeon.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     End If
                     ' This runs in the same pass as the 17th comma, right after the c = 16 branch
-                    ' sets timeon, so startc already points past that comma. s1 = res - LDI takes
-                    ' the rest of the line. Example: res = 63 with the comma at 60 gives s1 = 3, "
-                    ' 24", trimmed to "24". Later commas stay inside timeof because c is then 18
-                    ' and no branch matches. A line with fewer than 17 commas leaves the later
-                    ' fields holding their previous values.
+                    ' sets timeon, so fldStart already points past that comma. fldLen = vLen - ctr
+                    ' takes the rest of the line. Example: vLen = 63 with the comma at 60 gives
+                    ' fldLen = 3, " 24", trimmed to "24". Later commas stay inside timeof because c
+                    ' is then 18 and no branch matches. A line with fewer than 17 commas leaves the
+                    ' later fields holding their previous values.
                     If c = 17 Then
-                        s1 = res - LDI
-                        timeof.Text = Mid(result.Text, startc, s1)
+                        fldLen = vLen - ctr
+                        timeof.Text = Mid(result.Text, fldStart, fldLen)
                         timeof.Text = timeof.Text.Trim
-                        startc = LDI + 1
+                        fldStart = ctr + 1
                         c = c + 1
                     End If
                 End If
 
             Next
-            ' Edit stays off until Button5_Click re-adds the line.
+            ' Edit stays off until Button7_Click re-adds the line.
             bedit.Enabled = False
             Button7.Text = "OK"
             ' Remove matches by value. With duplicate lines the first equal entry goes, which
@@ -715,48 +714,48 @@ Public Class enex
     End Sub
 
     ''' <summary>
-    ''' Inverse of the table in Button1_Click: selects the sky item whose code matches enx. A code
-    ''' not listed leaves sky on its previous selection, and Make then writes that item's code
+    ''' Inverse of the table in Button1_Click: selects the sky item whose code matches skycode. A
+    ''' code not listed leaves sky on its previous selection, and Make then writes that item's code
     ''' instead.
     ''' </summary>
-    Public Sub enxe()
-        If enx = 2 Then
+    Public Sub selectsky()
+        If skycode = 2 Then
             sky.SelectedIndex = 0
-        ElseIf enx = 29 Then
+        ElseIf skycode = 29 Then
             sky.SelectedIndex = 1
-        ElseIf enx = 19 Then
+        ElseIf skycode = 19 Then
             sky.SelectedIndex = 2
-        ElseIf enx = 18 Then
+        ElseIf skycode = 18 Then
             sky.SelectedIndex = 3
-        ElseIf enx = 0 Then
+        ElseIf skycode = 0 Then
             sky.SelectedIndex = 4
-        ElseIf enx = 25 Then
+        ElseIf skycode = 25 Then
             sky.SelectedIndex = 5
-        ElseIf enx = 20 Then
+        ElseIf skycode = 20 Then
             sky.SelectedIndex = 6
-        ElseIf enx = 21 Then
+        ElseIf skycode = 21 Then
             sky.SelectedIndex = 7
-        ElseIf enx = 17 Then
+        ElseIf skycode = 17 Then
             sky.SelectedIndex = 8
-        ElseIf enx = 23 Then
+        ElseIf skycode = 23 Then
             sky.SelectedIndex = 9
-        ElseIf enx = 30 Then
+        ElseIf skycode = 30 Then
             sky.SelectedIndex = 10
-        ElseIf enx = 22 Then
+        ElseIf skycode = 22 Then
             sky.SelectedIndex = 11
-        ElseIf enx = 11 Then
+        ElseIf skycode = 11 Then
             sky.SelectedIndex = 12
-        ElseIf enx = 24 Then
+        ElseIf skycode = 24 Then
             sky.SelectedIndex = 13
-        ElseIf enx = 28 Then
+        ElseIf skycode = 28 Then
             sky.SelectedIndex = 14
-        ElseIf enx = 1 Then
+        ElseIf skycode = 1 Then
             sky.SelectedIndex = 15
-        ElseIf enx = 6 Then
+        ElseIf skycode = 6 Then
             sky.SelectedIndex = 16
-        ElseIf enx = 7 Then
+        ElseIf skycode = 7 Then
             sky.SelectedIndex = 17
-        ElseIf enx = 5 Then
+        ElseIf skycode = 5 Then
             sky.SelectedIndex = 18
         End If
     End Sub
@@ -764,7 +763,7 @@ Public Class enex
     ''' Shows the exit rotation read from a parsed line. Any value other than 0, 90, 180 or 270 goes
     ''' into rexittxt and makes it visible, so Make writes that value back unchanged.
     ''' </summary>
-    Public Sub roationex()
+    Public Sub rotationex()
         If rotex = 0 Then
             ' When the index changes, setting SelectedItem first raises rexit's
             ' SelectedIndexChanged, which sets its own picture. The Visible lines below then
