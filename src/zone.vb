@@ -5,24 +5,24 @@ Public Class zone
     ''' </summary>
     Dim nmbr, nmbre As Integer
 
-    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ycord1.TextChanged
+    Private Sub ycord1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ycord1.TextChanged
 
     End Sub
 
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xcord1.TextChanged
+    Private Sub xcord1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xcord1.TextChanged
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xcord.TextChanged
+    Private Sub xcord_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xcord.TextChanged
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zcord.TextChanged
+    Private Sub zcord_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zcord.TextChanged
 
     End Sub
 
-    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cusname.TextChanged
+    Private Sub cusname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cusname.TextChanged
 
     End Sub
 
@@ -94,7 +94,7 @@ Public Class zone
     ''' Button7's caption doubles as a mode flag. "Add Line" appends a new line, while "OK" puts
     ''' back a line taken out by Edit.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If result.Text = "" Then
             MsgBox("IPL line not found.", MsgBoxStyle.Information)
             Exit Sub
@@ -174,7 +174,7 @@ Public Class zone
     ''' out of the main editor.
     ''' </summary>
     Private Sub Retr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retr.Click
-        Dim col As Integer = 0
+        Dim span As Integer = 0
         Dim found As Boolean = False
         Dim line_text As String
         Dim had As Integer = lst.Items.Count
@@ -199,18 +199,18 @@ Public Class zone
 
                 lst.Items.Add(line_text)
                 ' Adds one for the line separator. For example, lines of 10 and 12 characters give
-                ' col = 24, which is the span cut below.
-                col = col + Len(line_text) + 1
+                ' span = 24, which is the span cut below.
+                span = span + Len(line_text) + 1
 
             End If
         Next
 
-        ' The collected lines sit directly after the header, so they go as one block of col
+        ' The collected lines sit directly after the header, so they go as one block of span
         ' characters.
-        iplmain.Text1.SelectionLength = col
+        iplmain.Text1.SelectionLength = span
         iplmain.Text1.SelectedText = ""
 
-        If col = 0 Then
+        If span = 0 Then
 
             MsgBox("No Line Found.", MsgBoxStyle.Information)
 
@@ -236,86 +236,86 @@ Public Class zone
             End If
 
             result.Text = lst.SelectedItem
-            Dim l_1 As String
-            Dim i, type, to_do As Integer
+            Dim vLen As Integer
+            Dim i, commas, fldStart As Integer
             Dim char_ As String
-            l_1 = Len(result.Text)
-            type = 0
-            ' type counts the commas seen so far. Fields 1 (the fixed 0) and 8 (the fixed 1) are
+            vLen = Len(result.Text)
+            commas = 0
+            ' commas counts the commas seen so far. Fields 1 (the fixed 0) and 8 (the fixed 1) are
             ' skipped. For example, "ENOS_BMX, 0, 1646, -2852, 57, 1643, -2850, 61, 1, Bmfit"
             ' gives xcord1 = 1646 and gxtname = Bmfit.
-            For i = 1 To l_1
+            For i = 1 To vLen
                 char_ = Mid(result.Text, i, 1)
                 If char_ = "," Then
-                    If type = 0 Then
+                    If commas = 0 Then
                         cusname.Text = Mid(result.Text, 1, i - 1)
                         cusname.Text = cusname.Text.Trim
-                        to_do = i + 1
-                        type = type + 1
-                    ElseIf type = 1 Then
+                        fldStart = i + 1
+                        commas = commas + 1
+                    ElseIf commas = 1 Then
 
-                        to_do = i + 1
-                        type = type + 1
-                    ElseIf type = 2 Then
-                        Dim typecount As Integer
-                        typecount = i - to_do
-                        xcord1.Text = Mid(result.Text, to_do, typecount)
+                        fldStart = i + 1
+                        commas = commas + 1
+                    ElseIf commas = 2 Then
+                        Dim fldLen As Integer
+                        fldLen = i - fldStart
+                        xcord1.Text = Mid(result.Text, fldStart, fldLen)
                         xcord1.Text = xcord1.Text.Trim
-                        to_do = i + 1
-                        type = type + 1
-                    ElseIf type = 3 Then
-                        Dim typecount As Integer
-                        typecount = i - to_do
-                        ycord1.Text = Mid(result.Text, to_do, typecount)
+                        fldStart = i + 1
+                        commas = commas + 1
+                    ElseIf commas = 3 Then
+                        Dim fldLen As Integer
+                        fldLen = i - fldStart
+                        ycord1.Text = Mid(result.Text, fldStart, fldLen)
                         ycord1.Text = ycord1.Text.Trim
-                        to_do = i + 1
-                        type = type + 1
-                    ElseIf type = 4 Then
-                        Dim typecount As Integer
-                        typecount = i - to_do
-                        zcord1.Text = Mid(result.Text, to_do, typecount)
+                        fldStart = i + 1
+                        commas = commas + 1
+                    ElseIf commas = 4 Then
+                        Dim fldLen As Integer
+                        fldLen = i - fldStart
+                        zcord1.Text = Mid(result.Text, fldStart, fldLen)
                         zcord1.Text = zcord1.Text.Trim
-                        to_do = i + 1
-                        type = type + 1
-                    ElseIf type = 5 Then
-                        Dim typecount As Integer
-                        typecount = i - to_do
-                        xcord.Text = Mid(result.Text, to_do, typecount)
+                        fldStart = i + 1
+                        commas = commas + 1
+                    ElseIf commas = 5 Then
+                        Dim fldLen As Integer
+                        fldLen = i - fldStart
+                        xcord.Text = Mid(result.Text, fldStart, fldLen)
                         xcord.Text = xcord.Text.Trim
-                        to_do = i + 1
-                        type = type + 1
-                    ElseIf type = 6 Then
-                        Dim typecount As Integer
-                        typecount = i - to_do
-                        ycord.Text = Mid(result.Text, to_do, typecount)
+                        fldStart = i + 1
+                        commas = commas + 1
+                    ElseIf commas = 6 Then
+                        Dim fldLen As Integer
+                        fldLen = i - fldStart
+                        ycord.Text = Mid(result.Text, fldStart, fldLen)
                         ycord.Text = ycord.Text.Trim
-                        to_do = i + 1
-                        type = type + 1
-                    ElseIf type = 7 Then
-                        Dim typecount As Integer
-                        typecount = i - to_do
-                        zcord.Text = Mid(result.Text, to_do, typecount)
+                        fldStart = i + 1
+                        commas = commas + 1
+                    ElseIf commas = 7 Then
+                        Dim fldLen As Integer
+                        fldLen = i - fldStart
+                        zcord.Text = Mid(result.Text, fldStart, fldLen)
                         zcord.Text = zcord.Text.Trim
-                        to_do = i + 1
-                        type = type + 1
-                    ElseIf type = 8 Then
+                        fldStart = i + 1
+                        commas = commas + 1
+                    ElseIf commas = 8 Then
 
-                        to_do = i + 1
-                        type = type + 1
+                        fldStart = i + 1
+                        commas = commas + 1
                     End If
 
                     ' Runs right after the ninth comma and takes the rest of the line as the
-                    ' label. type then becomes 10, so any later comma stays inside the label.
-                    If type = 9 Then
-                        Dim typecount As Integer
-                        ' For example, with l_1 = 20 and the ninth comma at i = 14, this takes 6
+                    ' label. commas then becomes 10, so any later comma stays inside the label.
+                    If commas = 9 Then
+                        Dim fldLen As Integer
+                        ' For example, with vLen = 20 and the ninth comma at i = 14, this takes 6
                         ' characters starting at i + 1. That covers the space, which Trim then
                         ' drops.
-                        typecount = l_1 - i
-                        gxtname.Text = Mid(result.Text, to_do, typecount)
+                        fldLen = vLen - i
+                        gxtname.Text = Mid(result.Text, fldStart, fldLen)
                         gxtname.Text = gxtname.Text.Trim
-                        to_do = i + 1
-                        type = type + 1
+                        fldStart = i + 1
+                        commas = commas + 1
                     End If
                 End If
             Next
@@ -340,78 +340,78 @@ Public Class zone
 
         ' With nothing selected this sets result to an empty string and the loop does not run.
         result.Text = lst.SelectedItem
-        Dim l_1 As String
-        Dim i, type, to_do As Integer
+        Dim vLen As Integer
+        Dim i, commas, fldStart As Integer
         Dim char_ As String
-        l_1 = Len(result.Text)
-        type = 0
-        For i = 1 To l_1
+        vLen = Len(result.Text)
+        commas = 0
+        For i = 1 To vLen
             char_ = Mid(result.Text, i, 1)
             If char_ = "," Then
-                If type = 0 Then
+                If commas = 0 Then
                     cusname.Text = Mid(result.Text, 1, i - 1)
                     cusname.Text = cusname.Text.Trim
-                    to_do = i + 1
-                    type = type + 1
-                ElseIf type = 1 Then
+                    fldStart = i + 1
+                    commas = commas + 1
+                ElseIf commas = 1 Then
 
-                    to_do = i + 1
-                    type = type + 1
-                ElseIf type = 2 Then
-                    Dim typecount As Integer
-                    typecount = i - to_do
-                    xcord1.Text = Mid(result.Text, to_do, typecount)
+                    fldStart = i + 1
+                    commas = commas + 1
+                ElseIf commas = 2 Then
+                    Dim fldLen As Integer
+                    fldLen = i - fldStart
+                    xcord1.Text = Mid(result.Text, fldStart, fldLen)
                     xcord1.Text = xcord1.Text.Trim
-                    to_do = i + 1
-                    type = type + 1
-                ElseIf type = 3 Then
-                    Dim typecount As Integer
-                    typecount = i - to_do
-                    ycord1.Text = Mid(result.Text, to_do, typecount)
+                    fldStart = i + 1
+                    commas = commas + 1
+                ElseIf commas = 3 Then
+                    Dim fldLen As Integer
+                    fldLen = i - fldStart
+                    ycord1.Text = Mid(result.Text, fldStart, fldLen)
                     ycord1.Text = ycord1.Text.Trim
-                    to_do = i + 1
-                    type = type + 1
-                ElseIf type = 4 Then
-                    Dim typecount As Integer
-                    typecount = i - to_do
-                    zcord1.Text = Mid(result.Text, to_do, typecount)
+                    fldStart = i + 1
+                    commas = commas + 1
+                ElseIf commas = 4 Then
+                    Dim fldLen As Integer
+                    fldLen = i - fldStart
+                    zcord1.Text = Mid(result.Text, fldStart, fldLen)
                     zcord1.Text = zcord1.Text.Trim
-                    to_do = i + 1
-                    type = type + 1
-                ElseIf type = 5 Then
-                    Dim typecount As Integer
-                    typecount = i - to_do
-                    xcord.Text = Mid(result.Text, to_do, typecount)
+                    fldStart = i + 1
+                    commas = commas + 1
+                ElseIf commas = 5 Then
+                    Dim fldLen As Integer
+                    fldLen = i - fldStart
+                    xcord.Text = Mid(result.Text, fldStart, fldLen)
                     xcord.Text = xcord.Text.Trim
-                    to_do = i + 1
-                    type = type + 1
-                ElseIf type = 6 Then
-                    Dim typecount As Integer
-                    typecount = i - to_do
-                    ycord.Text = Mid(result.Text, to_do, typecount)
+                    fldStart = i + 1
+                    commas = commas + 1
+                ElseIf commas = 6 Then
+                    Dim fldLen As Integer
+                    fldLen = i - fldStart
+                    ycord.Text = Mid(result.Text, fldStart, fldLen)
                     ycord.Text = ycord.Text.Trim
-                    to_do = i + 1
-                    type = type + 1
-                ElseIf type = 7 Then
-                    Dim typecount As Integer
-                    typecount = i - to_do
-                    zcord.Text = Mid(result.Text, to_do, typecount)
+                    fldStart = i + 1
+                    commas = commas + 1
+                ElseIf commas = 7 Then
+                    Dim fldLen As Integer
+                    fldLen = i - fldStart
+                    zcord.Text = Mid(result.Text, fldStart, fldLen)
                     zcord.Text = zcord.Text.Trim
-                    to_do = i + 1
-                    type = type + 1
-                ElseIf type = 8 Then
+                    fldStart = i + 1
+                    commas = commas + 1
+                ElseIf commas = 8 Then
 
-                    to_do = i + 1
-                    type = type + 1
+                    fldStart = i + 1
+                    commas = commas + 1
                 End If
 
-                If type = 9 Then
-                    Dim typecount As Integer
-                    typecount = l_1 - i
-                    gxtname.Text = Mid(result.Text, to_do, typecount)
+                If commas = 9 Then
+                    Dim fldLen As Integer
+                    fldLen = vLen - i
+                    gxtname.Text = Mid(result.Text, fldStart, fldLen)
                     gxtname.Text = gxtname.Text.Trim
-                    to_do = i + 1
-                    type = type + 1
+                    fldStart = i + 1
+                    commas = commas + 1
                 End If
             End If
         Next
