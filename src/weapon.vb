@@ -250,28 +250,28 @@ Public Class weapon
         End If
     End Sub
     Private Sub Retr_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Retr.Click
-        Dim package As Integer = 0
+        Dim span As Integer = 0
         Dim line As String
-        Dim enter As Boolean
+        Dim found As Boolean
         Dim had As Integer = lst.Items.Count
-        enter = False
+        found = False
 
         For i As Integer = 0 To iplmain.Text1.Lines.Length - 1
             line = iplmain.Text1.Lines(i)
             If line = "pick" Then
-                enter = True
+                found = True
                 ' Lines are matched exactly, with no trimming. Removal starts at the first line
                 ' after the header.
                 iplmain.Text1.SelectionStart = iplmain.Text1.GetFirstCharIndexFromLine(i + 1)
             ElseIf line = "end" Then
                 ' Only the first "pick" section is taken, so the cut below stays inside it.
-                If enter Then Exit For
+                If found Then Exit For
             Else
-                If enter Then
+                If found Then
                     lst.Items.Add(line)
                     ' The + 1 covers one separator char per line. Lines of 10 and 7 chars give 19
                     ' chars to remove.
-                    package = package + Len(line) + 1
+                    span = span + Len(line) + 1
                 End If
             End If
         Next
@@ -279,9 +279,9 @@ Public Class weapon
 
         ' The found lines are cut from the main text here. FormClosing writes the list back under
         ' "pick".
-        iplmain.Text1.SelectionLength = package
+        iplmain.Text1.SelectionLength = span
         iplmain.Text1.SelectedText = ""
-        If package = 0 Then
+        If span = 0 Then
             MsgBox("No Line Found.", MsgBoxStyle.Information)
         Else
             MsgBox(lst.Items.Count - had & " Line(s) found." & Environment.NewLine & _
@@ -298,7 +298,7 @@ Public Class weapon
     Private Sub bedit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bedit.Click
 
         Try
-            Dim ftr As Integer
+            Dim commas As Integer
             Dim fldStart As Integer
             Dim fldLen As Integer
             Dim ctr As Integer
@@ -312,47 +312,47 @@ Public Class weapon
             Else
 
                 result.Text = lst.SelectedItem
-                Dim vLen As String = Len(result.Text)
+                Dim vLen As Integer = Len(result.Text)
 
-                ' Splits the line on commas. ftr counts the commas seen so far. For "26, 1, 2, 3"
+                ' Splits the line on commas. commas counts the commas seen so far. For "26, 1, 2, 3"
                 ' (11 chars, commas at 4, 7 and 10), wep is "26,", x is "1", y is "2", and the
                 ' third comma makes z the remaining 11 - 10 = 1 char, "3".
-                For ctr = 1 To CInt(vLen)
+                For ctr = 1 To vLen
                     tmp = Mid(result.Text, ctr, 1)
                     If tmp = "," Then
-                        If ftr = 0 Then
+                        If commas = 0 Then
                             ' wep keeps the trailing comma, so weapn compares a value such as
                             ' "26,".
                             wep = Mid(result.Text, 1, ctr)
                             weapn()
                             fldStart = ctr + 1
-                            ftr = ftr + 1
-                        ElseIf ftr = 1 Then
+                            commas = commas + 1
+                        ElseIf commas = 1 Then
                             fldLen = ctr - fldStart
                             xcord.Text = Mid(result.Text, fldStart, fldLen)
                             xcord.Text = xcord.Text.Trim()
                             fldStart = ctr + 1
-                            ftr = ftr + 1
-                        ElseIf ftr = 2 Then
+                            commas = commas + 1
+                        ElseIf commas = 2 Then
                             fldLen = ctr - fldStart
                             ycord.Text = Mid(result.Text, fldStart, fldLen)
                             ycord.Text = ycord.Text.Trim()
                             fldStart = ctr + 1
-                            ftr = ftr + 1
+                            commas = commas + 1
 
                         End If
 
                         ' This is not an ElseIf: the third comma both finishes y and starts z. z
                         ' takes everything after the third comma, including any further commas,
-                        ' since ftr is then 4 and no branch matches again. A line with fewer than
+                        ' since commas is then 4 and no branch matches again. A line with fewer than
                         ' three commas leaves the missing fields at their previous values.
-                        If ftr = 3 Then
+                        If commas = 3 Then
 
-                            fldLen = CInt(vLen - ctr)
+                            fldLen = vLen - ctr
                             zcord.Text = Mid(result.Text, fldStart, fldLen)
                             zcord.Text = zcord.Text.Trim()
                             fldStart = ctr + 1
-                            ftr = ftr + 1
+                            commas = commas + 1
 
                         End If
 
@@ -489,7 +489,7 @@ Public Class weapon
 
 
     Private Sub lst_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lst.DoubleClick
-        Dim ftr As Integer
+        Dim commas As Integer
         Dim fldStart As Integer
         Dim fldLen As Integer
         Dim ctr As Integer
@@ -501,38 +501,38 @@ Public Class weapon
             ' Loads the fields only. The item stays in the list and Button7 keeps its text, so Add
             ' Line after this appends a copy.
             result.Text = lst.SelectedItem
-            Dim vLen As String = Len(result.Text)
+            Dim vLen As Integer = Len(result.Text)
 
-            For ctr = 1 To CInt(vLen)
+            For ctr = 1 To vLen
                 tmp = Mid(result.Text, ctr, 1)
                 If tmp = "," Then
-                    If ftr = 0 Then
+                    If commas = 0 Then
                         wep = Mid(result.Text, 1, ctr)
                         weapn()
                         fldStart = ctr + 1
-                        ftr = ftr + 1
-                    ElseIf ftr = 1 Then
+                        commas = commas + 1
+                    ElseIf commas = 1 Then
                         fldLen = ctr - fldStart
                         xcord.Text = Mid(result.Text, fldStart, fldLen)
                         xcord.Text = xcord.Text.Trim()
                         fldStart = ctr + 1
-                        ftr = ftr + 1
-                    ElseIf ftr = 2 Then
+                        commas = commas + 1
+                    ElseIf commas = 2 Then
                         fldLen = ctr - fldStart
                         ycord.Text = Mid(result.Text, fldStart, fldLen)
                         ycord.Text = ycord.Text.Trim()
                         fldStart = ctr + 1
-                        ftr = ftr + 1
+                        commas = commas + 1
 
                     End If
 
-                    If ftr = 3 Then
+                    If commas = 3 Then
 
-                        fldLen = CInt(vLen - ctr)
+                        fldLen = vLen - ctr
                         zcord.Text = Mid(result.Text, fldStart, fldLen)
                         zcord.Text = zcord.Text.Trim()
                         fldStart = ctr + 1
-                        ftr = ftr + 1
+                        commas = commas + 1
 
                     End If
 
