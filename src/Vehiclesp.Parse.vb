@@ -20,7 +20,7 @@ Partial Public Class Vehiclesp
 
     Dim vehin As Integer
     Dim rot As String
-    Sub roation()
+    Sub rotation()
         ' rot is compared as a number. Only 0, 90, 180 and 270 get a preview picture. Any other
         ' value hides all four pictures and shows the raw text in roatxt.
         If rot = 0 Then
@@ -72,74 +72,74 @@ Partial Public Class Vehiclesp
         Try
             result.Text = lst.SelectedItem
             Dim i As Integer
-            Dim x, j As Integer
+            Dim commas, j As Integer
             Dim l As Integer
-            Dim s As String = Len(result.Text)
-            For i = 1 To s
-                Dim y As String = Mid(result.Text, i, 1)
-                If y = "," Then
-                    ' x counts the commas seen so far, and j is the 1-based start of the current
-                    ' field. Example: "12,34," gives xcord "12" at i=3, then j=4, l=6-4=2 and ycord
-                    ' "34".
-                    If x = 0 Then
+            Dim vLen As Integer = Len(result.Text)
+            For i = 1 To vLen
+                Dim ch As String = Mid(result.Text, i, 1)
+                If ch = "," Then
+                    ' commas counts the commas seen so far, and j is the 1-based start of the
+                    ' current field. Example: "12,34," gives xcord "12" at i=3, then j=4, l=6-4=2
+                    ' and ycord "34".
+                    If commas = 0 Then
                         xcord.Text = Mid(result.Text, 1, i - 1)
                         j = i + 1
-                        x = x + 1
-                    ElseIf x = 1 Then
+                        commas = commas + 1
+                    ElseIf commas = 1 Then
                         l = i - j
                         ycord.Text = Mid(result.Text, j, l)
                         ycord.Text = ycord.Text.Trim()
                         j = i + 1
-                        x = x + 1
-                    ElseIf x = 2 Then
+                        commas = commas + 1
+                    ElseIf commas = 2 Then
                         l = i - j
                         zcord.Text = Mid(result.Text, j, l)
                         zcord.Text = zcord.Text.Trim()
                         j = i + 1
-                        x = x + 1
-                    ElseIf x = 3 Then
+                        commas = commas + 1
+                    ElseIf commas = 3 Then
                         l = i - j
-                        ' rot keeps the raw, untrimmed text. roation() reads it, so it must be set
+                        ' rot keeps the raw, untrimmed text. rotation() reads it, so it must be set
                         ' before that call.
                         rot = Mid(result.Text, j, l)
-                        roation()
+                        rotation()
                         j = i + 1
-                        x = x + 1
-                    ElseIf x = 4 Then
+                        commas = commas + 1
+                    ElseIf commas = 4 Then
                         l = i - j
                         ' The field text is converted to Integer on assignment, before vehi() runs.
                         vehin = Mid(result.Text, j, l)
                         vehi()
                         j = i + 1
-                        x = x + 1
-                    ElseIf x = 5 Then
+                        commas = commas + 1
+                    ElseIf commas = 5 Then
                         l = i - j
                         prim.Text = Mid(result.Text, j, l)
                         prim.Text = prim.Text.Trim()
                         j = i + 1
-                        x = x + 1
-                    ElseIf x = 6 Then
+                        commas = commas + 1
+                    ElseIf commas = 6 Then
                         l = i - j
                         secon.Text = Mid(result.Text, j, l)
                         secon.Text = secon.Text.Trim()
                         j = i + 1
-                        x = x + 1
-                    ElseIf x = 7 Then
+                        commas = commas + 1
+                    ElseIf commas = 7 Then
                         ' The eighth field is passed over without being shown.
                         j = i + 1
-                        x = x + 1
-                    ElseIf x = 8 Then
+                        commas = commas + 1
+                    ElseIf commas = 8 Then
                         l = i - j
                         alarm.Text = Mid(result.Text, j, l)
                         alarm.Text = alarm.Text.Trim()
                         j = i + 1
-                        x = x + 1
-                    ElseIf x = 9 Then
+                        commas = commas + 1
+                    ElseIf commas = 9 Then
                         l = i - j
                         door.Text = Mid(result.Text, j, l)
                         door.Text = door.Text.Trim()
                         j = i + 1
-                        x = x + 1
+                        commas = commas + 1
                     End If
                 End If
             Next i
