@@ -21,7 +21,7 @@ Partial Public Class color1
     ''' visible the first match wins and the other three are hidden. If none is visible, no branch
     ''' runs and the buttons stay hidden for good, so anything that hides all four stops the cycle.
     ''' </summary>
-    Private Sub Timer1_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Setting all four flags in every branch keeps exactly one button visible after the tick,
         ' even if an earlier state had several showing.
         If red.Visible = True Then

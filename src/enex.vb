@@ -368,10 +368,10 @@ Public Class enex
             MsgBox("Please Select Line First.", MsgBoxStyle.Information)
             Exit Sub
         End If
-        Dim result1 As DialogResult
+        Dim answer As DialogResult
         'Displays the MessageBox.
-        result1 = MessageBox.Show("Do You Want To Delete This Line?", "IPL HELPER", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        Select Case result1
+        answer = MessageBox.Show("Do You Want To Delete This Line?", "IPL HELPER", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        Select Case answer
             Case DialogResult.Yes
                 lst.Items.Remove(lst.SelectedItem)
 

@@ -77,7 +77,7 @@ Module iplsection
     ''' out of the main editor as one block from the line after that header.
     ''' </summary>
     Sub retrieve(ByVal header As String, ByVal lst As ListBox, ByVal bedit As Button, ByVal Retr As Button)
-        Dim col As Integer = 0
+        Dim span As Integer = 0
         Dim found As Boolean = False
         Dim lines() As String = iplmain.Text1.Lines
         Dim had As Integer = lst.Items.Count
@@ -90,14 +90,14 @@ Module iplsection
                 If found Then Exit For
             ElseIf found = True Then
                 lst.Items.Add(lines(h))
-                col = col + Len(lines(h)) + 1
+                span = span + Len(lines(h)) + 1
             End If
         Next
 
-        iplmain.Text1.SelectionLength = col
+        iplmain.Text1.SelectionLength = span
         iplmain.Text1.SelectedText = ""
 
-        If col = 0 Then
+        If span = 0 Then
             MsgBox("No Line Found.", MsgBoxStyle.Information)
         Else
             MsgBox(lst.Items.Count - had & " Line(s) found." & Environment.NewLine & "The line(s) deleted from IPL and when click on exit all line(s) will add/back automatically to their positions", MsgBoxStyle.Information)

@@ -379,11 +379,11 @@ Public Class weapon
         Else
 
 
-            Dim val As DialogResult
-            val = MessageBox.Show("Do You Want To Delete This Line?", "IPL HELPER", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            Dim answer As DialogResult
+            answer = MessageBox.Show("Do You Want To Delete This Line?", "IPL HELPER", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
             ' Choosing No leaves the list unchanged.
-            Select Case val
+            Select Case answer
                 Case Windows.Forms.DialogResult.Yes
                     lst.Items.Remove(lst.SelectedItem)
                 Case Windows.Forms.DialogResult.No

@@ -158,10 +158,10 @@ Public Class zone
             Exit Sub
         End If
 
-        Dim result As New DialogResult
-        result = MessageBox.Show("Do You Want To Delete This Line?", "IPL HELPER", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        Dim answer As DialogResult
+        answer = MessageBox.Show("Do You Want To Delete This Line?", "IPL HELPER", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-        Select Case result
+        Select Case answer
             Case System.Windows.Forms.DialogResult.Yes
 
                 lst.Items.Remove(lst.SelectedItem)
