@@ -8,7 +8,7 @@ Public Class iplmain
     ''' instead of returning. The prompt clears it again when that save did not end the program,
     ''' so a later save returns as usual.
     ''' </summary>
-    Private closing As Boolean = False
+    Private quitting As Boolean = False
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         weapon.Show()
     End Sub
@@ -192,7 +192,7 @@ Public Class iplmain
 
                     ' End stops the program here, so the savechk reset and title update below only
                     ' run for saves not started from the close prompt.
-                    If closing = True Then
+                    If quitting = True Then
                         End
                     End If
                     savechk = False
@@ -214,7 +214,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If closing = True Then
+                    If quitting = True Then
                         End
                     End If
                     savechk = False
@@ -228,7 +228,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If closing = True Then
+                    If quitting = True Then
                         End
                     End If
                     savechk = False
@@ -241,7 +241,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If closing = True Then
+                    If quitting = True Then
                         End
                     End If
                     savechk = False
@@ -254,7 +254,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If closing = True Then
+                    If quitting = True Then
                         End
                     End If
                     savechk = False
@@ -270,7 +270,7 @@ Public Class iplmain
                     lblmsg.TextAlign = ContentAlignment.MiddleLeft
                     lblmsg.Font = New Font("Microsoft Sans Serif", 8.25)
 
-                    If closing = True Then
+                    If quitting = True Then
                         End
                     End If
                     savechk = False
@@ -292,14 +292,14 @@ Public Class iplmain
             Select Case MessageBox.Show("The file has changed. Do you want to save changes?", "IPL HELPER", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case Windows.Forms.DialogResult.Yes
                     ' This must be set before SaveFile so that a successful save ends the program.
-                    closing = True
+                    quitting = True
                     ' Hidden first because End skips the normal close, and the tray icon would
                     ' otherwise stay in the notification area.
                     NIcon.Visible = False
                     ' Still running here means the save did not finish, so the close is called off
                     ' and the tray icon comes back.
                     SaveFile()
-                    closing = False
+                    quitting = False
                     NIcon.Visible = True
                     Return False
                 Case Windows.Forms.DialogResult.No
@@ -412,7 +412,7 @@ Public Class iplmain
         Me.Text = "IPL Helper - " & Mid(Open.FileName, Start + 1, Open.FileName.Length - Start)
     End Sub
     ''' <summary>
-    ''' Always asks for a path and makes it the current file. Unlike SaveFile, it ignores closing
+    ''' Always asks for a path and makes it the current file. Unlike SaveFile, it ignores quitting
     ''' and never ends the program.
     ''' </summary>
     Public Sub saveas()
